@@ -1,0 +1,4 @@
+Namespace TreeksLicensingLibrary2
+    Public Class TLLInterface
+    End Class
+End Namespace
