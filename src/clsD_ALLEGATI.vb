@@ -227,7 +227,7 @@ Public Class clsD_ALLEGATI
 
         ' False when the attachment is also linked to any group other than vIdGruppo. True when it
         ' has no group links or is linked only to that group.
-        If RowCountSqlGenerico("SELECT ID FROM D_ALLEGATI_GRUPPI WHERE ID_ALLEGATO=" & vIdAllegato.ToString & " AND ID_GRUPPO<>" & vIdGruppo.ToString) > 0 Then
+        If RowCountSqlGenerico("SELECT ID FROM D_ALLEGATI_GRUPPO WHERE ID_ALLEGATO=" & vIdAllegato.ToString & " AND ID_D_GRUPPO<>" & vIdGruppo.ToString) > 0 Then
             Return False
         End If
 

@@ -399,7 +399,7 @@ ORDER BY dbo.CRM_DIARIO.ID, dbo.CRM_DIARIO.DATA"
         ' A new company was already inserted when ID_AZIENDA was set, so cancelling removes its
         ' dashboard, activities, diary and then the company row itself.
         If cNuovo = True Then
-            EseguiSql("DELETE FROM CRM_DASHBOARD WHERE ID_AZIENDA=" & cIdAzienda.ToString)
+            EseguiSql("DELETE FROM CRM_DASHBOARD WHERE ID=" & cIdAzienda.ToString)
             EseguiSql("DELETE FROM CRM_ATTIVITA WHERE ID_DASHBOARD=" & cIdAzienda.ToString)
             EseguiSql("DELETE FROM CRM_DIARIO WHERE ID_DASHBOARD=" & cIdAzienda.ToString)
             EseguiSql("DELETE FROM TD_AZIENDE WHERE ID=" & cIdAzienda.ToString)

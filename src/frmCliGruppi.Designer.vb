@@ -206,7 +206,7 @@ Partial Class frmCliGruppi
         Me.GridColumn4.AppearanceHeader.Options.UseTextOptions = True
         Me.GridColumn4.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         Me.GridColumn4.Caption = "C"
-        Me.GridColumn4.FieldName = "COMPLETATO"
+        Me.GridColumn4.FieldName = "COMPILATO"
         Me.GridColumn4.MaxWidth = 25
         Me.GridColumn4.MinWidth = 25
         Me.GridColumn4.Name = "GridColumn4"

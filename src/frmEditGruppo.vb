@@ -203,7 +203,7 @@ ORDER BY ORDINE, ID"
                 MsgBoxEsteso("Non è possibile eliminare la sezione perchè contiene delle domande", 5)
                 Exit Sub
             End If
-            If RowCountSqlGenerico("SELECT ID FROM D_GRUPPI WHERE ID_T_GRUPPI=" & vIdRecord.ToString) > 0 Then
+            If RowCountSqlGenerico("SELECT ID FROM D_GRUPPI WHERE ID_T_GRUPPO=" & vIdRecord.ToString) > 0 Then
                 MsgBoxEsteso("Non è possibile eliminare il gruppo perchè utilizzato in fascicoli clienti", 5)
                 Exit Sub
             End If

@@ -13,7 +13,7 @@ Public Class frmEditModelloDomanda
             If cNuovo Then
                 ' ID_DOMANDA and NUOVO must be set before this, since the duplicate check reads
                 ' them; a duplicate keeps the previous template.
-                If VerificaEsistenzaSQL("SELECT COUNT(ID) FROM dbo.T_DOMANDE_MODELLI WHERE ID_DOMANDA=" + cIdDomanda.ToString + " AND ID_MODELLO='" + Replace(value, "'", "''") + "'") Then
+                If VerificaEsistenzaSQL("SELECT ID FROM dbo.T_DOMANDE_MODELLI WHERE ID_DOMANDA=" + cIdDomanda.ToString + " AND ID_MODELLO='" + Replace(value, "'", "''") + "'") Then
                     MsgBoxEsteso("Attenzione. Il modello selezionato è già stato associato a questa domanda", 10)
                     Exit Property
                 End If
