@@ -8,27 +8,27 @@ Partial Public Class frmEditDebito
     Friend WithEvents GridFascicoli As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridViewFascicoli As DevExpress.XtraGrid.Views.Grid.GridView
 
-    Private Sub SimpleButton7_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton7_Click(sender As Object, e As EventArgs) Handles SimpleButton7.Click
         Me.Close()
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         VisualizzaRateo1()
     End Sub
 
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
         VisualizzaRateo2()
     End Sub
 
-    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         VisualizzaRateo3()
     End Sub
 
-    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
         VisualizzaRateo4()
     End Sub
 
-    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
         VisualizzaRateo5()
     End Sub
 
@@ -75,7 +75,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
         Dim RowIndex As Integer = CType(cm.List, IBindingList).Find(pd, vid)
         GridViewFascicoli.FocusedRowHandle = RowIndex
     End Sub
-    Private Sub cmdAggiungi_Click(sender As Object, e As EventArgs)
+    Private Sub cmdAggiungi_Click(sender As Object, e As EventArgs) Handles cmdAggiungi.Click
         Dim vfrmNuovoAllegato As frmNuovoAllegato
         vfrmNuovoAllegato = New frmNuovoAllegato
         vfrmNuovoAllegato.ShowDialog()
@@ -111,7 +111,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
         End If
 
     End Sub
-    Private Sub cmdAggiorna_Click(sender As Object, e As EventArgs)
+    Private Sub cmdAggiorna_Click(sender As Object, e As EventArgs) Handles cmdAggiorna.Click
 
         If Me.Id = 0 Then
             Exit Sub
@@ -155,7 +155,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
         End If
     End Sub
 
-    Private Sub cmElimina_Click(sender As Object, e As EventArgs)
+    Private Sub cmElimina_Click(sender As Object, e As EventArgs) Handles cmElimina.Click
         If Me.Id() = 0 Then
             Exit Sub
         End If
@@ -181,7 +181,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
         clsD_ALLEGATI_DEBITO.Elimina(vidAllegato)
         AggiornaDati()
     End Sub
-    Private Sub SimpleButton6_Click(sender As Object, e As EventArgs)
+    Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click
 
         If Me.Id = 0 Then
             Exit Sub
@@ -346,7 +346,7 @@ WHERE        (dbo.D_SEZIONI.ID_FASCICOLO = " & vIdFascicolo.ToString & ") AND (d
             cFilestorage.Locate(vRow.Item("IDENTIFICATIVO"))
 
             If cFilestorage.SELEZIONATO Then
-                vDownload = cFilestorage.DownloadFile(cFilestorage.ID, xPath & cFilestorage.ID & "." & cFilestorage.ESTENSIONE, True, False)
+                vDownload = cFilestorage.DownloadFile(cFilestorage.ID, xPath & cFilestorage.ID & "." & cFilestorage.ESTENSIONE, True, True)
             End If
         Next
 
@@ -361,7 +361,7 @@ WHERE        (dbo.D_ALLEGATI_DEBITO.ID_D_VERSIONE = " & vIdFascicolo.ToString & 
                 cFilestorage.Locate(vRow.Item("IDENTIFICATIVO"))
 
                 If cFilestorage.SELEZIONATO Then
-                    vDownload = cFilestorage.DownloadFile(cFilestorage.ID, xPath & cFilestorage.ID & "." & cFilestorage.ESTENSIONE, True, False)
+                    vDownload = cFilestorage.DownloadFile(cFilestorage.ID, xPath & cFilestorage.ID & "." & cFilestorage.ESTENSIONE, True, True)
                 End If
             Next
         End If

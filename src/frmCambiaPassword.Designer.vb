@@ -76,7 +76,7 @@ Partial Class frmCambiaPassword
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(351, 112)
+        Me.ClientSize = New System.Drawing.Size(351, 128)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdConferma)
         Me.Controls.Add(Me.txtVerificaPassword)

@@ -100,6 +100,8 @@ Partial Class frmCliSelezionaFascicolo
         'GridColumn5
         '
         Me.GridColumn5.Caption = "ULTIMA REVISIONE"
+        Me.GridColumn5.DisplayFormat.FormatString = "d"
+        Me.GridColumn5.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn5.FieldName = "DATA_AGGIORNAMENTO"
         Me.GridColumn5.Name = "GridColumn5"
         Me.GridColumn5.Visible = True
@@ -216,7 +218,7 @@ Partial Class frmCliSelezionaFascicolo
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(760, 366)
+        Me.ClientSize = New System.Drawing.Size(760, 382)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdAnnulla)
         Me.Controls.Add(Me.cmdConferma)

@@ -30,21 +30,21 @@ Partial Class frmLegendaColonneDomande
         Me.txtLegenda.Name = "txtLegenda"
         Me.txtLegenda.Properties.ReadOnly = True
         Me.txtLegenda.Size = New System.Drawing.Size(596, 260)
-        Me.txtLegenda.TabIndex = 0
+        Me.txtLegenda.TabIndex = 1
         '
         'cmdChiudi
         '
         Me.cmdChiudi.Location = New System.Drawing.Point(504, 282)
         Me.cmdChiudi.Name = "cmdChiudi"
         Me.cmdChiudi.Size = New System.Drawing.Size(104, 28)
-        Me.cmdChiudi.TabIndex = 1
+        Me.cmdChiudi.TabIndex = 0
         Me.cmdChiudi.Text = "Chiudi"
         '
         'frmLegendaColonneDomande
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(620, 320)
+        Me.ClientSize = New System.Drawing.Size(620, 336)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdChiudi)
         Me.Controls.Add(Me.txtLegenda)

@@ -63,6 +63,8 @@ Partial Class frmPostazioni
         'GridColumn2
         '
         Me.GridColumn2.Caption = "RILASCIO"
+        Me.GridColumn2.DisplayFormat.FormatString = "d"
+        Me.GridColumn2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn2.FieldName = "DATA_RILASCIO"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.Visible = True
@@ -72,6 +74,8 @@ Partial Class frmPostazioni
         'GridColumn3
         '
         Me.GridColumn3.Caption = "AGGIORNATA"
+        Me.GridColumn3.DisplayFormat.FormatString = "d"
+        Me.GridColumn3.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn3.FieldName = "DATA_AGGIORNAMENTO"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.Visible = True
@@ -114,7 +118,7 @@ Partial Class frmPostazioni
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(522, 366)
+        Me.ClientSize = New System.Drawing.Size(522, 382)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdChiudi)
         Me.Controls.Add(Me.cmdElimina)

@@ -103,6 +103,8 @@ Partial Class frmSelezionaModelli
         'GridColumn6
         '
         Me.GridColumn6.Caption = "DATA"
+        Me.GridColumn6.DisplayFormat.FormatString = "d"
+        Me.GridColumn6.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn6.FieldName = "DATA"
         Me.GridColumn6.Name = "GridColumn6"
         Me.GridColumn6.Visible = True
@@ -147,7 +149,7 @@ Partial Class frmSelezionaModelli
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(760, 366)
+        Me.ClientSize = New System.Drawing.Size(760, 382)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdAnnulla)
         Me.Controls.Add(Me.cmdConferma)

@@ -123,7 +123,7 @@ Partial Class frmSelezionaProfessionisti
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(512, 366)
+        Me.ClientSize = New System.Drawing.Size(512, 382)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdAnnulla)
         Me.Controls.Add(Me.cmdConferma)

@@ -155,7 +155,7 @@ Partial Class frmSelezionaUtenti
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
-        Me.ClientSize = New System.Drawing.Size(470, 400)
+        Me.ClientSize = New System.Drawing.Size(470, 416)
         Me.ControlBox = False
         Me.Controls.Add(Me.cmdAnnulla)
         Me.Controls.Add(Me.cmdConferma)

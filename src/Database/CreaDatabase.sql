@@ -492,6 +492,22 @@ CREATE TABLE D_CRISI (
     SCE_9 bit NOT NULL DEFAULT 0
 );
 
+-- Packages the Developer publishes (file in FILESTORAGE, id 'PKG' + ID) and the version each workstation installed.
+CREATE TABLE SYS_PACKAGES (
+    ID bigint NOT NULL PRIMARY KEY,
+    NOME_FILE nvarchar(260) COLLATE NOCASE NOT NULL DEFAULT '',
+    VERSIONE int NOT NULL DEFAULT 1,
+    DATA datetime
+);
+
+CREATE TABLE SYS_PACKAGES_POSTAZIONI (
+    ID bigint NOT NULL PRIMARY KEY,
+    ID_PACKAGE bigint NOT NULL DEFAULT 0,
+    HWID nvarchar(100) COLLATE NOCASE NOT NULL DEFAULT '',
+    VERSIONE int NOT NULL DEFAULT 0,
+    DATA datetime
+);
+
 -- Rows the program needs. TICKET (the last id handed out) lies above every id seeded here.
 INSERT INTO SISTEMA (ID, TICKET, FILENUMBER, VER_A, VER_B, VER_C, VER_D) VALUES (1, 1000, 0, 1, 0, 0, 0);
 -- The program's version (TALVOVEX.vbproj <Version>): the start then finds no newer one.

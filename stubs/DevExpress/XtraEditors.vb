@@ -242,6 +242,7 @@ Namespace DevExpress.XtraEditors
             Dim v As Object = EditValue
             If Object.Equals(v, lastValue) Then Return
             lastValue = v
+            If props.Loading Then Return
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
@@ -362,7 +363,7 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
-    ''' <summary>A whole-number editor (unless IsFloatValue); the Up and Down keys step it by one.</summary>
+    ''' <summary>A number editor, of whole numbers unless IsFloatValue, up to MaxValue when one is set.</summary>
     Public Class SpinEdit
         Inherits ButtonEdit
 
@@ -388,20 +389,13 @@ Namespace DevExpress.XtraEditors
         Friend Overrides Function ParseText(s As String) As Object
             Dim v As Object = Numbers.Parse(s)
             If v IsNot Nothing AndAlso Not Properties.IsFloatValue Then v = Math.Round(CDec(v))
+            If v IsNot Nothing AndAlso Properties.MaxValue > 0 AndAlso CDec(v) > Properties.MaxValue Then v = Properties.MaxValue
             Return v
         End Function
 
         Friend Overrides Function FormatValue(v As Object) As String
             Return Numbers.Format(v, Properties.NumberFormat)
         End Function
-
-        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
-            MyBase.OnKeyDown(e)
-            If Properties.ReadOnly OrElse (e.KeyCode <> Keys.Up AndAlso e.KeyCode <> Keys.Down) Then Return
-            Dim v As Decimal = Value + If(e.KeyCode = Keys.Up, 1D, -1D)
-            If v >= Properties.MinValue AndAlso (Properties.MaxValue = 0 OrElse v <= Properties.MaxValue) Then Value = v
-            e.Handled = True
-        End Sub
     End Class
 
     ''' <summary>A date editor: the text is a short date; its button drops a calendar. Empty is Nothing
@@ -520,6 +514,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            If Properties IsNot Nothing AndAlso Properties.Loading Then Return
             MyBase.OnCheckedChanged(e)
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
@@ -556,6 +551,7 @@ Namespace DevExpress.XtraEditors
                 For i As Integer = 0 To Controls.Count - 1
                     DirectCast(Controls(i), RadioButton).Checked = (i = value)
                 Next
+                If Properties.Loading Then Return
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
@@ -714,10 +710,16 @@ Namespace DevExpress.XtraEditors.Repository
         Friend Overridable Sub ShowBorder(show As Boolean)
         End Sub
 
+        ''' <summary>True between BeginInit and EndInit, while the Designer sets the editor up: the
+        ''' values it sets then raise no change events.</summary>
+        Friend Loading As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Loading = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Loading = False
             Initialized()
         End Sub
 
@@ -845,7 +847,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemButtonEdit
         Public Property IsFloatValue As Boolean = True
-        Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
 
         Friend Sub New(edit As SpinEdit)

@@ -130,6 +130,7 @@ Namespace DevExpress.XtraGrid
             End Try
             mBinding = True
             Grid.DataSource = Nothing
+            Grid.DataMember = ""
             Grid.Columns.Clear()
             If view IsNot Nothing Then
                 Dim props As PropertyDescriptorCollection = If(l Is Nothing, Nothing, ListBindingHelper.GetListItemProperties(l))
@@ -142,8 +143,9 @@ Namespace DevExpress.XtraGrid
                 Footer.Visible = view.OptionsView.ShowFooter
             End If
             If l IsNot Nothing Then
-                Grid.DataMember = mDataMember
+                ' Mono's DataGridView clears DataMember when DataSource changes: the member goes second.
                 Grid.DataSource = mDataSource
+                Grid.DataMember = mDataMember
                 ' A sort the user chose by a header click stays on the list: its column keeps the glyph.
                 Dim bl As IBindingList = TryCast(l, IBindingList)
                 If bl IsNot Nothing AndAlso bl.SupportsSorting AndAlso bl.IsSorted AndAlso bl.SortProperty IsNot Nothing Then
@@ -219,7 +221,7 @@ Namespace DevExpress.XtraGrid
                 Exit Sub
             End If
             Dim c As GridColumn = DirectCast(col.Tag, GridColumn)
-            Dim args As New CustomColumnDisplayTextEventArgs(c, e.RowIndex, e.Value, c.DisplayFormat.GetDisplayText(e.Value))
+            Dim args As New CustomColumnDisplayTextEventArgs(c, e.RowIndex, c.DisplayFormat.GetDisplayText(e.Value))
             view.RaiseCustomColumnDisplayText(args)
             e.Value = args.DisplayText
             e.FormattingApplied = True
@@ -368,13 +370,11 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property ListSourceRowIndex As Integer
-        Public ReadOnly Property Value As Object
         Public Property DisplayText As String
 
-        Public Sub New(column As GridColumn, listSourceRowIndex As Integer, value As Object, displayText As String)
+        Public Sub New(column As GridColumn, listSourceRowIndex As Integer, displayText As String)
             Me.Column = column
             Me.ListSourceRowIndex = listSourceRowIndex
-            Me.Value = value
             Me.DisplayText = displayText
         End Sub
     End Class

@@ -50,7 +50,7 @@ Namespace Global.System.Data.SqlClient
                     Case "ON"
                         If pila.Count = 0 Then Continue For
                         Dim j = pila.Pop()
-                        If fineJoin.Skip(j + 1).Any(Function(f) livello(f - 1) = liv AndAlso f < m.Index) Then
+                        If fineJoin.Skip(j + 1).Any(Function(f) livello(f - 1) = liv) Then
                             inserimenti.Add(fineJoin(j), " (")
                             inserimenti.Add(m.Index, ") ")
                         End If

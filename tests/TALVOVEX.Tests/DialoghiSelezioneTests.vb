@@ -2,7 +2,8 @@ Imports System.Reflection
 Imports DevExpress.XtraGrid.Views.Grid
 
 ' The selection dialogs, each opened as the program opens it, behind the licence: studio 7 with its
-' client company 11 (what RecuperaAttributiLicenza would have set).
+' client company 11 (what RecuperaAttributiLicenza would have set); the licence options and the ribbon
+' as RecuperaOpzioniLicenza and ImpostaButtonBar would set them.
 Public Class DialoghiSelezioneTests
     Implements IDisposable
 
@@ -11,6 +12,11 @@ Public Class DialoghiSelezioneTests
     Public Sub New()
         licIdStudio = 7
         xIdAzienda = 11
+        xAppLicenzaDemo = False
+        xAppLicenzaCliente = False
+        xAppLicenzaStudio = False
+        xAppLicenzaProfessionista = False
+        xAppLicenzaDeveloper = False
         xAziIdFascicolo = 0
         xAziFascicoloBloccato = False
         xAziTipologiaAzienda = 1
@@ -26,11 +32,13 @@ Public Class DialoghiSelezioneTests
     <Fact>
     Public Sub SelezionaFascicolo_NuovoDaModello_Avvisi_Scelta()
         CreaModello()
+        xAppLicenzaCliente = True
         Dim nuovo As Long
         Dim avvisi As DataTable = Nothing
         Using avvio As New frmAvvio, risposte As New RispostaDialoghi
             avvio.Timer1.Enabled = False
             avvio.Show()
+            avvio.ImpostaButtonBar()
             risposte.Poi(Sub(f)
                              Dim sel = DirectCast(f, frmCliSelezionaFascicolo)
                              sel.cmdNuovo.PerformClick()
@@ -87,11 +95,13 @@ Public Class DialoghiSelezioneTests
         Db.Esegui("INSERT INTO D_ALLEGATI (ID, ID_AZIENDA, ID_FASCICOLO, IDENTIFICATIVO, DESCRIZIONE) VALUES (40, 11, 20, 'FF0000AA001', 'Visura')")
         Db.Esegui("INSERT INTO D_ALLEGATI_GRUPPO (ID, ID_D_GRUPPO, ID_ALLEGATO) VALUES (41, " & gruppo & ", 40)")
 
+        xAppLicenzaCliente = True
         Dim copia As Long
         Dim righeDopoElimina As Integer
         Using avvio As New frmAvvio, risposte As New RispostaDialoghi
             avvio.Timer1.Enabled = False
             avvio.Show()
+            avvio.ImpostaButtonBar()
             risposte.Poi(Sub(f)
                              Dim sel = DirectCast(f, frmCliSelezionaFascicolo)
                              sel.GridViewFascicoli.FocusedRowHandle = Riga(sel.GridViewFascicoli, "ID", 20)
@@ -120,9 +130,9 @@ Public Class DialoghiSelezioneTests
         Assert.True(origine.BLOCCATO)
         ' The zip holds the attachment the copy shares with its source.
         Dim zip = File.ReadAllBytes(Path.Combine(Db.Cartella, "ALLEGATI FASCICOLO.zip"))
-        Assert.Equal(1, BitConverter.ToUInt16(zip, zip.Length - 12))
+        Assert.Equal(1, CInt(BitConverter.ToUInt16(zip, zip.Length - 12)))
         Dim voce = UnicoFileDelloZip(zip)
-        Assert.StartsWith("FF0000AA001.txt", voce.Nome)
+        Assert.Equal("FF0000AA001.txt", voce.Nome)
         Assert.Equal("Visura camerale Rossi Srl", voce.Testo)
         ' The copy is gone with its sections; the source stays.
         Assert.Equal(1, righeDopoElimina)
@@ -273,10 +283,12 @@ Public Class DialoghiSelezioneTests
     Public Sub Modelli_NuovoConFileDaGestioneModelli()
         Dim modelloXlsx = Path.Combine(Db.Cartella, "Schema bilancio.xlsx")
         File.WriteAllBytes(modelloXlsx, {1, 2, 3, 4})
+        xAppLicenzaStudio = True
         Dim righe As Integer
         Using avvio As New frmAvvio, risposte As New RispostaDialoghi
             avvio.Timer1.Enabled = False
             avvio.Show()
+            avvio.ImpostaButtonBar()
             risposte.Poi(Sub(f)
                              Dim sel = DirectCast(f, frmSelezionaModelli)
                              sel.cmdNuovo.PerformClick()
@@ -290,11 +302,13 @@ Public Class DialoghiSelezioneTests
                              m.txtDescrizione.Text = "Modello bilancio"
                              m.txtVersione.Text = "1"
                              m.TIPOLOGIA = "EXCEL"
+                             ' The file dialog opens in the folder of the file.
+                             m.OpenFileDialog1.InitialDirectory = Db.Cartella
                              m.SimpleButton2.PerformClick()
                              m.SimpleButton8.PerformClick()
                          End Sub)
             risposte.Poi(Sub(f) RispostaDialoghi.Premi(f, "Yes"))   ' Il caricamento del file impedirà ...
-            risposte.Poi(Sub(f) ScegliFile(f, modelloXlsx, "Open"))
+            risposte.Poi(Sub(f) ScegliFile(f, "Schema bilancio.xlsx", "Open"))
             PremiNelRibbon(avvio, avvio.BarButtonItem8)
             risposte.Verifica()
         End Using
@@ -417,7 +431,7 @@ Public Class DialoghiSelezioneTests
         End Using
         Assert.Equal(9, colonne.Count)
         For Each caption In colonne
-            Assert.Contains(righe, Function(r) r.StartsWith(caption & vbTab) AndAlso r.Length > caption.Length + 10)
+            Assert.Contains(righe, Function(r) r.StartsWith(caption & ": ") AndAlso r.Length > caption.Length + 10)
         Next
     End Sub
 
@@ -449,7 +463,7 @@ Public Class DialoghiSelezioneTests
         editor.Controls.OfType(Of Button)().First().PerformClick()
     End Sub
 
-    ' Types the path in a file dialog and presses its button.
+    ' Types the file name in a file dialog and presses its button.
     Private Shared Sub ScegliFile(f As Form, file As String, pulsante As String)
         Dim nome = RispostaDialoghi.Controlli(f).OfType(Of ComboBox)().First(Function(c) TypeOf c.Parent Is Form AndAlso c.Location.Y = RispostaDialoghi.Controlli(f).OfType(Of Label)().First(Function(l) l.Text = "File name:").Location.Y)
         nome.Text = file

@@ -4,7 +4,8 @@ Imports System.Reflection
 ' Poi acts, in order, on the next modal form that appears. A WinForms timer looks for it; modal
 ' loops keep the timer running, and the answer is posted so that it may open further dialogs.
 ' A dialog that nobody answers is closed after a few seconds and listed in NonPrevisti; an answer
-' that fails closes its dialog. Verifica, after the action, reports both.
+' that fails closes its dialog. After a minute every modal form still open is closed, so that a test
+' fails rather than hangs. Verifica, after the action, reports all of these.
 Public Class RispostaDialoghi
     Implements IDisposable
 
@@ -17,6 +18,7 @@ Public Class RispostaDialoghi
     ' Titles of the dialogs that nobody answered.
     Public ReadOnly NonPrevisti As New List(Of String)
     Private ReadOnly mErrori As New List(Of Exception)
+    Private ReadOnly mScadenza As Date = Date.Now.AddMinutes(1)
 
     Public Sub New()
         AddHandler mTimer.Tick, AddressOf Controlla
@@ -28,18 +30,17 @@ Public Class RispostaDialoghi
         Return Me
     End Function
 
-    Public ReadOnly Property Rimaste As Integer
-        Get
-            Return mRisposte.Count
-        End Get
-    End Property
-
     Private Sub Controlla(sender As Object, e As EventArgs)
         For Each f In mAperti.Keys.ToList()
             If Not f.Visible Then mAperti.Remove(f)
         Next
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse Not f.Modal Then Continue For
+            If Date.Now > mScadenza Then
+                NonPrevisti.Add("still open after a minute: " & f.Text)
+                f.Close()
+                Continue For
+            End If
             If mAperti.ContainsKey(f) Then
                 ' Answered, or waiting for an answer that never came.
                 If mAperti(f) <> Date.MaxValue AndAlso Date.Now > mAperti(f) Then
