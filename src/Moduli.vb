@@ -19,7 +19,7 @@ Module Moduli
     ''' Opens a file with the program the desktop associates with it.
     ''' </summary>
     Public Sub ShellExecute(vPercorso As String)
-        Process.Start(vPercorso)
+        ApriFile(vPercorso)
     End Sub
 
     ''' <summary>

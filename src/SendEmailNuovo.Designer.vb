@@ -40,10 +40,10 @@ Partial Class SendEmailNuovo
         '
         'txtMittente
         '
-        Me.txtMittente.Location = New System.Drawing.Point(80, 12)
+        Me.txtMittente.Location = New System.Drawing.Point(92, 12)
         Me.txtMittente.Name = "txtMittente"
         Me.txtMittente.Properties.ReadOnly = True
-        Me.txtMittente.Size = New System.Drawing.Size(392, 20)
+        Me.txtMittente.Size = New System.Drawing.Size(380, 20)
         Me.txtMittente.TabIndex = 1
         '
         'LabelControl1
@@ -56,9 +56,9 @@ Partial Class SendEmailNuovo
         '
         'EmailTo
         '
-        Me.EmailTo.Location = New System.Drawing.Point(80, 38)
+        Me.EmailTo.Location = New System.Drawing.Point(92, 38)
         Me.EmailTo.Name = "EmailTo"
-        Me.EmailTo.Size = New System.Drawing.Size(392, 20)
+        Me.EmailTo.Size = New System.Drawing.Size(380, 20)
         Me.EmailTo.TabIndex = 3
         '
         'LabelControl2
@@ -71,9 +71,9 @@ Partial Class SendEmailNuovo
         '
         'Oggetto
         '
-        Me.Oggetto.Location = New System.Drawing.Point(80, 64)
+        Me.Oggetto.Location = New System.Drawing.Point(92, 64)
         Me.Oggetto.Name = "Oggetto"
-        Me.Oggetto.Size = New System.Drawing.Size(392, 20)
+        Me.Oggetto.Size = New System.Drawing.Size(380, 20)
         Me.Oggetto.TabIndex = 5
         '
         'LabelControl3
@@ -86,9 +86,9 @@ Partial Class SendEmailNuovo
         '
         'TextBoxBody
         '
-        Me.TextBoxBody.Location = New System.Drawing.Point(80, 90)
+        Me.TextBoxBody.Location = New System.Drawing.Point(92, 90)
         Me.TextBoxBody.Name = "TextBoxBody"
-        Me.TextBoxBody.Size = New System.Drawing.Size(392, 150)
+        Me.TextBoxBody.Size = New System.Drawing.Size(380, 150)
         Me.TextBoxBody.TabIndex = 7
         '
         'cmdInvia

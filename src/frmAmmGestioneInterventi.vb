@@ -103,14 +103,14 @@ WHERE        (dbo.D_DOMANDE.A_INTERVENTO = 1) AND (dbo.D_VERSIONI.BLOCCATO = 0) 
     End Function
 
     ''' <summary>
-    ''' Finds the row whose "ID" matches vid in the bound list and focuses it.
+    ''' Finds the row whose "ID_DOMANDA" matches vid in the bound list and focuses it.
     ''' </summary>
     Private Sub PuntaRecord(ByVal vid As Long)
         Dim MyCm As CurrencyManager = DirectCast(BindingContext(GridSezioni.DataSource, GridSezioni.DataMember), CurrencyManager)
         Dim pdc As PropertyDescriptorCollection
         pdc = MyCm.GetItemProperties()
         Dim pd As PropertyDescriptor
-        pd = pdc("ID")
+        pd = pdc("ID_DOMANDA")
         Dim irow As Integer
         irow = CType(MyCm.List, IBindingList).Find(pd, vid)
         GridViewSezioni.FocusedRowHandle = irow

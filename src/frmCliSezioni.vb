@@ -89,10 +89,8 @@ ORDER BY dbo.T_SEZIONI.ORDINE"
             Dim vIdSezione As Long = Me.Id
             Dim vfrmCliGruppi As New frmCliGruppi With {.ID_SEZIONE = vIdSezione}
             vfrmCliGruppi.ShowDialog()
-            ' The timer acts only once fAggiornaSezione becomes True. Clearing it here means the
-            ' dialog must set it again before a refresh runs.
+            ' The timer acts only once fAggiornaSezione becomes True, as the dialog's Chiudi sets it.
             fIdSezione = vIdSezione
-            fAggiornaSezione = False
             Me.TimerAggiornamento.Enabled = True
         End If
     End Sub
@@ -106,8 +104,10 @@ ORDER BY dbo.T_SEZIONI.ORDINE"
 
     Private Sub TimerAggiornamento_Tick(sender As Object, e As EventArgs) Handles TimerAggiornamento.Tick
         If fAggiornaSezione = True Then
-            ' The flag is cleared first, so each request is handled by a single 500 ms tick.
+            ' The flag is cleared first, so each request is handled by a single 500 ms tick; the
+            ' timer stops, as frmCliGruppi's does, so that a closed window takes no later request.
             fAggiornaSezione = False
+            TimerAggiornamento.Enabled = False
             Dim cls As New clsD_SEZIONI
             cls.Locate(fIdSezione)
             cls.AggiornaValidazione()

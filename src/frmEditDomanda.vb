@@ -195,6 +195,7 @@ Public Class frmEditDomanda
         Dim rc As Long
 
         NewOB.ID_DOMANDA = cIdDomanda
+        NewOB.NUOVO = True
 
         NewOB.ShowDialog()
         If NewOB.Tag Is "C" Then

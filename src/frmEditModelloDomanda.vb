@@ -73,7 +73,7 @@ Public Class frmEditModelloDomanda
 
     Private Sub SimpleButton8_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click
         ' Salva
-        If cNuovo AndAlso (cIdModello = 0) Then
+        If cNuovo AndAlso (cIdModello = "") Then
             MsgBoxEsteso("Selezionare un modello", 5)
             Exit Sub
         End If

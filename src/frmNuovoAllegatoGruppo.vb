@@ -89,6 +89,7 @@ Public Class frmNuovoAllegatoGruppo
             PannelloScadenza.Visible = True
             If cAllegatoGruppo.PREAVVISO Then
                 chkPreavviso.Checked = True
+                cPreavviso = True
                 PannelloPreavviso.Visible = True
             Else
                 PannelloPreavviso.Visible = False
@@ -269,6 +270,7 @@ Public Class frmNuovoAllegatoGruppo
 
         If Not cEditing Then
             PannelloScadenza.Visible = chkScadenza.Checked
+            cScadenza = chkScadenza.Checked
             ' The frequency panel follows the expiry checkbox only when frequency is checked.
             If chkFrequenza.Checked Then
                 PannelloFrequenza.Visible = chkScadenza.Checked

@@ -72,6 +72,12 @@ Namespace DevExpress.XtraEditors
             Appearance.Bind(Me)
         End Sub
 
+        ' A label the designer left with no size (its text comes at run time) sizes itself to its text, wrapping or not.
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If width = 0 AndAlso height = 0 AndAlso (specified And BoundsSpecified.Size) = BoundsSpecified.Size Then AutoSize = True
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+        End Sub
+
         ''' <summary>With HTML allowed, the text's &lt;br&gt; breaks the line and other tags are dropped.</summary>
         Public Property AllowHtmlString As Boolean
             Get
