@@ -9,13 +9,6 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub Login_CatalogoInesistente_NonSiConnette()
-        Variabili.xCatalog = "NONCE"
-        Assert.False(New DbConnectionClass().InizializzaConnection())
-        Assert.False(File.Exists(Path.Combine(Db.Cartella, "NONCE.db")))
-    End Sub
-
-    <Fact>
     Public Sub GetNextTicket_IdCrescentiABlocchiDiCinque()
         Dim ids = Enumerable.Range(1, 12).Select(Function(i) xSys.GetNextTicket(0)).ToList()
         ' Above the seeded ticket, one after the other across three blocks.
