@@ -53,7 +53,6 @@ Namespace DevExpress.Utils
         Public Property UseBorderColor As Boolean
         Public Property UseFont As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions

@@ -6,10 +6,6 @@ Namespace DevExpress.XtraWaitForm
     Public Class WaitForm
         Inherits Form
 
-        Public Overridable Sub SetCaption(caption As String)
-            Text = caption
-        End Sub
-
         Public Overridable Sub SetDescription(description As String)
         End Sub
     End Class
