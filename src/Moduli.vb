@@ -33,6 +33,24 @@ Module Moduli
     End Function
 
     ''' <summary>
+    ''' As RiempiDataTable, for a command that carries its values as parameters.
+    ''' </summary>
+    Public Sub RiempiDataTableComando(ByRef vTabella As DataTable, ByVal vCmd As SqlClient.SqlCommand)
+        If Connection.State = ConnectionState.Closed Then
+            Connection.Open()
+        End If
+        Try
+            Using vAdapter As New SqlClient.SqlDataAdapter
+                vAdapter.SelectCommand = vCmd
+                vAdapter.Fill(vTabella)
+            End Using
+        Catch ex As Exception
+        Finally
+            Connection.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Start-up licence check: initialises the licence manager and tells whether the licence is valid.
     ''' </summary>
     Public Function AvvioProgramma() As Boolean

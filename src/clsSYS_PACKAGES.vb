@@ -80,11 +80,7 @@ Public Class clsSYS_PACKAGES
 
     Private Function Leggi(ByVal cmd As SqlCommand) As DataTable
         Dim dt As New DataTable
-        Dim da As New SqlDataAdapter
-        da.SelectCommand = cmd
-        Connection.Open()
-        da.Fill(dt)
-        Connection.Close()
+        RiempiDataTableComando(dt, cmd)
         Return dt
     End Function
 

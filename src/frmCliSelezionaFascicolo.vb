@@ -30,18 +30,7 @@ Public Class frmCliSelezionaFascicolo
 
     Private Sub BindData(ByVal vCmd As SqlCommand)
         cDataTable.Clear()
-        If Connection.State = ConnectionState.Closed Then
-            Connection.Open()
-        End If
-        Try
-            Using vAdapter As New SqlDataAdapter
-                vAdapter.SelectCommand = vCmd
-                vAdapter.Fill(cDataTable)
-            End Using
-        Catch ex As Exception
-        Finally
-            Connection.Close()
-        End Try
+        RiempiDataTableComando(cDataTable, vCmd)
         GridFascicoli.DataSource = Nothing
         GridFascicoli.DataSource = cDataTable
         GridFascicoli.Views(0).RefreshData()
@@ -117,10 +106,6 @@ Public Class frmCliSelezionaFascicolo
     Private Sub cmdElimina_Click(sender As Object, e As EventArgs) Handles cmdElimina.Click
         Dim lId As Long = Id()
         If lId = 0 Then Exit Sub
-        If lId = xAziIdFascicolo Then
-            MsgBox("Impossibile eliminare il fascicolo aperto.", MsgBoxStyle.Critical, cApplicationName)
-            Exit Sub
-        End If
         If MsgBox("Eliminare il fascicolo selezionato?", vbYesNo, cApplicationName) = vbNo Then Exit Sub
         Dim cD As New clsD_VERSIONI
         cD.EliminaFascicolo(lId)

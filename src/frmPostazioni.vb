@@ -24,18 +24,7 @@ Public Class frmPostazioni
 
     Private Sub BindData(ByVal vCmd As SqlCommand)
         cDataTable.Clear()
-        If Connection.State = ConnectionState.Closed Then
-            Connection.Open()
-        End If
-        Try
-            Using vAdapter As New SqlDataAdapter
-                vAdapter.SelectCommand = vCmd
-                vAdapter.Fill(cDataTable)
-            End Using
-        Catch ex As Exception
-        Finally
-            Connection.Close()
-        End Try
+        RiempiDataTableComando(cDataTable, vCmd)
         GridPostazioni.DataSource = Nothing
         GridPostazioni.DataSource = cDataTable
         GridPostazioni.Views(0).RefreshData()

@@ -29,18 +29,7 @@ Public Class frmSelezionaModelli
 
     Private Sub BindData(ByVal vCmd As SqlCommand)
         cDataTable.Clear()
-        If Connection.State = ConnectionState.Closed Then
-            Connection.Open()
-        End If
-        Try
-            Using vAdapter As New SqlDataAdapter
-                vAdapter.SelectCommand = vCmd
-                vAdapter.Fill(cDataTable)
-            End Using
-        Catch ex As Exception
-        Finally
-            Connection.Close()
-        End Try
+        RiempiDataTableComando(cDataTable, vCmd)
         GridModelli.DataSource = Nothing
         GridModelli.DataSource = cDataTable
         GridModelli.Views(0).RefreshData()

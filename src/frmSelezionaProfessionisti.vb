@@ -22,18 +22,7 @@ Public Class frmSelezionaProfessionisti
 
     Private Sub BindData(ByVal vCmd As SqlCommand)
         cDataTable.Clear()
-        If Connection.State = ConnectionState.Closed Then
-            Connection.Open()
-        End If
-        Try
-            Using vAdapter As New SqlDataAdapter
-                vAdapter.SelectCommand = vCmd
-                vAdapter.Fill(cDataTable)
-            End Using
-        Catch ex As Exception
-        Finally
-            Connection.Close()
-        End Try
+        RiempiDataTableComando(cDataTable, vCmd)
         GridProfessionisti.DataSource = Nothing
         GridProfessionisti.DataSource = cDataTable
         GridProfessionisti.Views(0).RefreshData()

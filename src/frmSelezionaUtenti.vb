@@ -32,18 +32,7 @@ Public Class frmSelezionaUtenti
 
     Private Sub BindData(ByVal vCmd As SqlCommand)
         cDataTable.Clear()
-        If Connection.State = ConnectionState.Closed Then
-            Connection.Open()
-        End If
-        Try
-            Using vAdapter As New SqlDataAdapter
-                vAdapter.SelectCommand = vCmd
-                vAdapter.Fill(cDataTable)
-            End Using
-        Catch ex As Exception
-        Finally
-            Connection.Close()
-        End Try
+        RiempiDataTableComando(cDataTable, vCmd)
         GridUtenti.DataSource = Nothing
         GridUtenti.DataSource = cDataTable
         GridUtenti.Views(0).RefreshData()
