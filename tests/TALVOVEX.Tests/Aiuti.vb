@@ -73,4 +73,33 @@ Public Module Aiuti
         Loop
     End Sub
 
+    ' The main window as frmAvvio's start leaves it behind the licence: start timer stopped, ribbon set
+    ' for the licence options the test has set.
+    Public Function ApriAvvio() As frmAvvio
+        Dim a As New frmAvvio
+        a.Timer1.Enabled = False
+        a.Show()
+        a.ImpostaButtonBar()
+        Return a
+    End Function
+
+    ' The shell stand-in of stubs/bin on PATH (once): ApriFile and ApriCartella start explorer.exe,
+    ' which logs what it is asked to open.
+    Public Sub StubBinNelPath(<Runtime.CompilerServices.CallerFilePath> Optional questoFile As String = "")
+        Dim cartella = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(questoFile), "..", "..", "stubs", "bin"))
+        Dim path0 = Environment.GetEnvironmentVariable("PATH")
+        If Not path0.StartsWith(cartella & ":") Then Environment.SetEnvironmentVariable("PATH", cartella & ":" & path0)
+    End Sub
+
+    Public ReadOnly LogShell As String = Path.Combine(If(Environment.GetEnvironmentVariable("TMPDIR"), "/tmp"), "talvovex-shell.log")
+
+    Public Function LunghezzaLog() As Long
+        Return If(File.Exists(LogShell), File.ReadAllText(LogShell).Length, 0)
+    End Function
+
+    ' What the shell stand-in logged since the log had this length.
+    Public Function Aperti(dopo As Long) As String
+        Return If(File.Exists(LogShell), File.ReadAllText(LogShell).Substring(CInt(dopo)), "")
+    End Function
+
 End Module

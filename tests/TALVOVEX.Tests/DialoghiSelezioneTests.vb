@@ -35,10 +35,7 @@ Public Class DialoghiSelezioneTests
         xAppLicenzaCliente = True
         Dim nuovo As Long
         Dim avvisi As DataTable = Nothing
-        Using avvio As New frmAvvio, risposte As New RispostaDialoghi
-            avvio.Timer1.Enabled = False
-            avvio.Show()
-            avvio.ImpostaButtonBar()
+        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f)
                              Dim sel = DirectCast(f, frmCliSelezionaFascicolo)
                              sel.cmdNuovo.PerformClick()
@@ -98,10 +95,7 @@ Public Class DialoghiSelezioneTests
         xAppLicenzaCliente = True
         Dim copia As Long
         Dim righeDopoElimina As Integer
-        Using avvio As New frmAvvio, risposte As New RispostaDialoghi
-            avvio.Timer1.Enabled = False
-            avvio.Show()
-            avvio.ImpostaButtonBar()
+        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f)
                              Dim sel = DirectCast(f, frmCliSelezionaFascicolo)
                              sel.GridViewFascicoli.FocusedRowHandle = Riga(sel.GridViewFascicoli, "ID", 20)
@@ -285,10 +279,7 @@ Public Class DialoghiSelezioneTests
         File.WriteAllBytes(modelloXlsx, {1, 2, 3, 4})
         xAppLicenzaStudio = True
         Dim righe As Integer
-        Using avvio As New frmAvvio, risposte As New RispostaDialoghi
-            avvio.Timer1.Enabled = False
-            avvio.Show()
-            avvio.ImpostaButtonBar()
+        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f)
                              Dim sel = DirectCast(f, frmSelezionaModelli)
                              sel.cmdNuovo.PerformClick()

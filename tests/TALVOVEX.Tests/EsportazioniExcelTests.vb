@@ -121,28 +121,13 @@ Public Class EsportazioniExcelTests
         Return file
     End Function
 
-    Private Shared Sub Attendi(condizione As Func(Of Boolean))
-        Dim limite = Date.Now.AddSeconds(10)
-        Do Until condizione() OrElse Date.Now > limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
-    ' ApriFile starts explorer.exe: the shell stand-in in stubs/bin (found from this file's folder)
-    ' logs what it was asked to open.
     Shared Sub New()
-        Environment.SetEnvironmentVariable("PATH", CartellaStubBin() & ":" & Environment.GetEnvironmentVariable("PATH"))
+        StubBinNelPath()
     End Sub
-
-    Private Shared Function CartellaStubBin(<Runtime.CompilerServices.CallerFilePath> Optional questoFile As String = "") As String
-        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(questoFile), "..", "..", "stubs", "bin"))
-    End Function
 
     Private Shared Sub AttendiShell(file As String)
-        Dim log = Path.Combine(If(Environment.GetEnvironmentVariable("TMPDIR"), "/tmp"), "talvovex-shell.log")
-        Attendi(Function() IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains("explorer.exe: " & file))
-        Assert.Contains("explorer.exe: " & file, IO.File.ReadAllText(log))
+        Attendi(Function() IO.File.Exists(LogShell) AndAlso IO.File.ReadAllText(LogShell).Contains("explorer.exe: " & file))
+        Assert.Contains("explorer.exe: " & file, IO.File.ReadAllText(LogShell))
         Directory.Delete(Path.GetDirectoryName(file), True)
     End Sub
 

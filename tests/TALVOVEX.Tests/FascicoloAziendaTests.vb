@@ -151,39 +151,15 @@ Public Class FascicoloAziendaTests
         Assert.Contains(aperte, Function(r) Text.RegularExpressions.Regex.IsMatch(r, "^explorer.exe: .*MODELLI.?Modelli Controllo di Gestione$"))
     End Sub
 
-    Private Shared Function ApriAvvio() As frmAvvio
-        Dim a As New frmAvvio
-        a.Timer1.Enabled = False
-        a.Show()
-        a.ImpostaButtonBar()
-        Return a
-    End Function
-
-    ' The shell stand-ins in stubs/bin log what they are asked to open.
     Shared Sub New()
-        Environment.SetEnvironmentVariable("PATH", CartellaStubBin() & ":" & Environment.GetEnvironmentVariable("PATH"))
+        StubBinNelPath()
     End Sub
-
-    Private Shared Function CartellaStubBin(<Runtime.CompilerServices.CallerFilePath> Optional questoFile As String = "") As String
-        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(questoFile), "..", "..", "stubs", "bin"))
-    End Function
-
-    Private Shared ReadOnly LogShell As String = Path.Combine(If(Environment.GetEnvironmentVariable("TMPDIR"), "/tmp"), "talvovex-shell.log")
-
-    Private Shared Function LunghezzaLog() As Long
-        Return If(File.Exists(LogShell), File.ReadAllText(LogShell).Length, 0)
-    End Function
 
     ' The lines with this text that the shell stand-ins logged since the log had this length, once there are as many as awaited.
     Private Shared Function AttendiShell(dopo As Long, testo As String, righe As Integer) As String()
-        Dim limite = Date.Now.AddSeconds(10)
-        Dim aperti As String() = {}
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(200)
-            If File.Exists(LogShell) Then aperti = File.ReadAllText(LogShell).Substring(CInt(dopo)).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(r) r.Contains(testo)).ToArray()
-        Loop Until aperti.Length >= righe OrElse Date.Now > limite
-        Return aperti
+        Dim righeCon = Function() Aperti(dopo).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(r) r.Contains(testo)).ToArray()
+        Attendi(Function() righeCon().Length >= righe)
+        Return righeCon()
     End Function
 
 End Class

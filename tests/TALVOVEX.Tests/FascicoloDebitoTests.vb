@@ -40,7 +40,7 @@ Public Class FascicoloDebitoTests
         Dim identificativi As List(Of String) = Nothing
         Dim aperta As Boolean = True
         Dim log = LunghezzaLog()
-        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
+        Using avvio = ApriAvvioConFascicolo(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f)
                              Dim d = DirectCast(f, frmEditDebito)
                              d.XtraTabControl1.SelectedTabPage = d.XtraTabPage4
@@ -103,7 +103,7 @@ Public Class FascicoloDebitoTests
         Dim bande As New List(Of String)
         Dim senzaB, conB As Color
         Dim riaperto As (A As Decimal, B As Decimal, Rapporto As Decimal, Testo As String, Larghezza As Integer) = Nothing
-        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
+        Using avvio = ApriAvvioConFascicolo(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f)
                              Dim d = DirectCast(f, frmEditDebito)
                              Assert.Equal("2025", d.lblAnnoInCorso.Text)
@@ -154,7 +154,7 @@ Public Class FascicoloDebitoTests
         licIDCODE = "ROSSI01"
         Dim coppie As New List(Of Boolean)
         Dim riaperto As List(Of Boolean) = Nothing
-        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
+        Using avvio = ApriAvvioConFascicolo(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f) RispostaDialoghi.Premi(f, "OK"))   ' più di 90 giorni
             avvio.InizializzaVariabilixAzienda()
             risposte.Poi(Sub(f)
@@ -195,7 +195,7 @@ Public Class FascicoloDebitoTests
         Dim passi As New List(Of List(Of String))
         Dim identificativi As List(Of String) = Nothing
         Dim log = LunghezzaLog()
-        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
+        Using avvio = ApriAvvioConFascicolo(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f)
                              Dim a = DirectCast(f, frmSegnaliCrisi)
                              a.cmdAggiungi.PerformClick()
@@ -241,7 +241,7 @@ Public Class FascicoloDebitoTests
     Public Sub SegnaliCrisi_IndicatoriRegistrati()
         Dim colori As New List(Of Color)
         Dim riaperto As List(Of Color) = Nothing
-        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
+        Using avvio = ApriAvvioConFascicolo(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f)
                              Dim s = DirectCast(f, frmSegnali)
                              s.valB8.Value = 10000
@@ -275,7 +275,7 @@ Public Class FascicoloDebitoTests
         Dim verbale = File("verbale.pdf", "Verbale INPS")
         Dim nuovoVerbale = File("verbale2.pdf", "Verbale INPS corretto")
         Dim passi As New List(Of List(Of String))
-        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
+        Using avvio = ApriAvvioConFascicolo(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f)
                              Dim s = DirectCast(f, frmSegnali)
                              s.XtraTabControl1.SelectedTabPage = s.XtraTabPage4
@@ -310,11 +310,8 @@ Public Class FascicoloDebitoTests
     End Sub
 
     ' The main window after the login with the active dossier loaded ("Carica Fascicolo Attivo").
-    Private Function ApriAvvio() As frmAvvio
-        Dim a As New frmAvvio
-        a.Timer1.Enabled = False
-        a.Show()
-        a.ImpostaButtonBar()
+    Private Function ApriAvvioConFascicolo() As frmAvvio
+        Dim a = ApriAvvio()
         PremiNelRibbon(a, a.BarButtonItem4)
         Return a
     End Function
@@ -338,45 +335,17 @@ Public Class FascicoloDebitoTests
                End Sub
     End Function
 
-    Private Shared Sub Attendi(condizione As Func(Of Boolean))
-        Dim limite = Date.Now.AddSeconds(10)
-        Do Until condizione() OrElse Date.Now > limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     Private Shared Function AScegliFile(file As String) As Action(Of Form)
         Return Sub(f) ScegliFile(f, Path.GetFileName(file), "Open")
     End Function
 
-    ' Viewing hands the file to the shell: the stand-in in stubs/bin logs it.
     Shared Sub New()
-        Environment.SetEnvironmentVariable("PATH", CartellaStubBin() & ":" & Environment.GetEnvironmentVariable("PATH"))
+        StubBinNelPath()
     End Sub
 
-    Private Shared Function CartellaStubBin(<Runtime.CompilerServices.CallerFilePath> Optional questoFile As String = "") As String
-        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(questoFile), "..", "..", "stubs", "bin"))
-    End Function
-
-    Private Shared ReadOnly LogShell As String = Path.Combine(If(Environment.GetEnvironmentVariable("TMPDIR"), "/tmp"), "talvovex-shell.log")
-
     ' What the shell stand-ins were asked to open since the log had this length.
-    Private Shared Function Aperti(dopo As Long) As String
-        If Not IO.File.Exists(LogShell) Then Return ""
-        Return IO.File.ReadAllText(LogShell).Substring(CInt(dopo))
-    End Function
-
-    Private Shared Function LunghezzaLog() As Long
-        Return If(IO.File.Exists(LogShell), IO.File.ReadAllText(LogShell).Length, 0)
-    End Function
-
     Private Shared Function AttendiShell(dopo As Long, atteso As String) As String
-        Dim limite = Date.Now.AddSeconds(10)
-        Do Until Aperti(dopo).Contains(atteso) OrElse Date.Now > limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        Attendi(Function() Aperti(dopo).Contains(atteso))
         Return Aperti(dopo)
     End Function
 

@@ -52,10 +52,7 @@ Public Class QuestionarioTests
         Dim si As List(Of String) = Nothing, v As List(Of String) = Nothing
         Dim pannelloSuNo, pannelloSuSi As Boolean
         xAziIdFascicolo = 0
-        Using avvio As New frmAvvio, risposte As New RispostaDialoghi
-            avvio.Timer1.Enabled = False
-            avvio.Show()
-            avvio.ImpostaButtonBar()
+        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
             PremiNelRibbon(avvio, avvio.BarButtonItem4)   ' Carica Fascicolo Attivo
             risposte.Poi(Sub(f)
                              Dim s = DirectCast(f, frmCliSezioni)
@@ -127,10 +124,7 @@ Public Class QuestionarioTests
     <Fact>
     Public Sub CheckList_SoloSezioniDiStrategia()
         Dim sezioni As List(Of String) = Nothing, sezioneV As List(Of String) = Nothing
-        Using avvio As New frmAvvio, risposte As New RispostaDialoghi
-            avvio.Timer1.Enabled = False
-            avvio.Show()
-            avvio.ImpostaButtonBar()
+        Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
             PremiNelRibbon(avvio, avvio.BarButtonItem4)   ' Carica Fascicolo Attivo
             risposte.Poi(Sub(f)
                              Dim s = DirectCast(f, frmCliSezioni)
@@ -378,13 +372,5 @@ Public Class QuestionarioTests
         Return g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(c.Index).FormattedValue)).ToList()
     End Function
 
-    ' Lets the forms' timers run until the condition holds (10 seconds at most).
-    Private Shared Sub Attendi(condizione As Func(Of Boolean))
-        Dim limite = Date.Now.AddSeconds(10)
-        Do Until condizione() OrElse Date.Now > limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
 
 End Class
