@@ -54,8 +54,17 @@ Public Class frmCliSelezionaFascicolo
         GridViewFascicoli.FocusedRowHandle = CType(cm.List, IBindingList).Find(pd, vid)
     End Sub
 
+    ''' <summary>
+    ''' The confirmed dossier becomes the company's active one, the one "Carica Fascicolo Attivo" loads.
+    ''' </summary>
     Public Sub Conferma()
         If Id() = 0 Then Exit Sub
+        Dim vCmd As New SqlCommand("UPDATE D_VERSIONI SET ATTIVA=CASE WHEN ID=@ID THEN 1 ELSE 0 END WHERE ID_AZIENDA=@ID_AZIENDA", Connection)
+        vCmd.Parameters.AddWithValue("@ID", Id())
+        vCmd.Parameters.AddWithValue("@ID_AZIENDA", cIdAzienda)
+        If Connection.State = ConnectionState.Closed Then Connection.Open()
+        vCmd.ExecuteNonQuery()
+        Connection.Close()
         Tag = "C"
         Hide()
     End Sub

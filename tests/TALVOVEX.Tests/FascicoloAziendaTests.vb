@@ -71,23 +71,40 @@ Public Class FascicoloAziendaTests
         Assert.True(xAllegatiCloud)
     End Sub
 
-    ' C4: no active dossier → message; one (2025, locked) → loaded and the group "Edit Fascicolo" enabled.
+    ' C4: no active dossier → message; the dossier confirmed in "Seleziona Fascicolo" is the one a fresh main
+    ' window loads, with the group "Edit Fascicolo" enabled; confirming the other one then makes that one loaded.
     <Fact>
     Public Sub CaricaFascicoloAttivo()
         Db.Esegui("INSERT INTO D_VERSIONI (ID, ID_STUDIO, ID_AZIENDA, DESCRIZIONE, ATTIVA, ANNO) VALUES (19, 7, 11, 'Fascicolo 2024', 0, 2024)")
+        Db.Esegui("INSERT INTO D_VERSIONI (ID, ID_STUDIO, ID_AZIENDA, DESCRIZIONE, ATTIVA, ANNO, BLOCCATO) VALUES (20, 7, 11, 'Fascicolo 2025', 0, 2025, 1)")
         Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
             risposte.Poi(Sub(f) RispostaDialoghi.Premi(f, "OK"))
             PremiNelRibbon(avvio, avvio.BarButtonItem4)
-            Assert.False(avvio.RibbonFascicolo.Enabled)
-            Db.Esegui("INSERT INTO D_VERSIONI (ID, ID_STUDIO, ID_AZIENDA, DESCRIZIONE, ATTIVA, ANNO, BLOCCATO) VALUES (20, 7, 11, 'Fascicolo 2025', 1, 2025, 1)")
-            PremiNelRibbon(avvio, avvio.BarButtonItem4)
             risposte.Verifica()
             Assert.Equal({"Non è stato selezionato alcun fascicolo"}, risposte.Messaggi)
-            Assert.True(avvio.RibbonFascicolo.Enabled)
+            Assert.False(avvio.RibbonFascicolo.Enabled)
         End Using
-        Assert.Equal(20L, xAziIdFascicolo)
-        Assert.Equal(2025S, xAziAnnoFascicolo)
-        Assert.True(xAziFascicoloBloccato)
+        For Each scelto In {20L, 19L}
+            Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
+                risposte.Poi(Sub(f)
+                                 Dim sel = DirectCast(f, frmCliSelezionaFascicolo)
+                                 sel.GridViewFascicoli.FocusedRowHandle = Riga(sel.GridViewFascicoli, "ID", scelto)
+                                 sel.cmdConferma.PerformClick()
+                             End Sub)
+                PremiNelRibbon(avvio, avvio.BarSelezionaFascicolo)
+                risposte.Verifica()
+            End Using
+            xAziIdFascicolo = 0
+            Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
+                PremiNelRibbon(avvio, avvio.BarButtonItem4)
+                risposte.Verifica()
+                Assert.Empty(risposte.Messaggi)
+                Assert.True(avvio.RibbonFascicolo.Enabled)
+            End Using
+            Assert.Equal(scelto, xAziIdFascicolo)
+            Assert.Equal(scelto = 20, xAziFascicoloBloccato)
+        Next
+        Assert.Equal(2024S, xAziAnnoFascicolo)
     End Sub
 
     ' C6: the header of the loaded dossier saved and shown again; once the dossier is locked, Registra is greyed.
