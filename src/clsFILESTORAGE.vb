@@ -173,34 +173,30 @@ Public Class clsFILESTORAGE
         vEstenzione = Right(vEstenzione, Len(vEstenzione) - 1)
         Dim Allegato() As Byte = File.ReadAllBytes(vFile)
 
-        If vCloud = True Then
+        ' The row is recorded in both modes, so that Locate finds a local file again: only the
+        ' cloud keeps the content.
+        Dim Fichierstream As Byte() = If(vCloud, Compress(Allegato), New Byte() {})
 
+        Dim Cmd As New SqlCommand()
+        Cmd.Connection = connFILESTORAGE
 
-            Dim Fichierstream As Byte()
-            Fichierstream = Compress(Allegato)
+        Try
+            connFILESTORAGE.Open()
+            Cmd.CommandText = "INSERT INTO FILESTORAGE(id, nome_file, contenuto, tipo, estensione)VALUES(@id, @filename, @content, @tipo, @estensione)"
+            Cmd.Parameters.Add(New SqlParameter("@id", vId))
+            Cmd.Parameters.Add(New SqlParameter("@filename", NewFileName))
+            Cmd.Parameters.Add(New SqlParameter("@content", Fichierstream))
+            Cmd.Parameters.Add(New SqlParameter("@tipo", vTipo))
+            Cmd.Parameters.Add(New SqlParameter("@estensione", vEstenzione))
+            Cmd.ExecuteNonQuery()
+            connFILESTORAGE.Close()
 
-            Dim Cmd As New SqlCommand()
-            Cmd.Connection = connFILESTORAGE
-
-            Try
-                connFILESTORAGE.Open()
-                Cmd.CommandText = "INSERT INTO FILESTORAGE(id, nome_file, contenuto, tipo, estensione)VALUES(@id, @filename, @content, @tipo, @estensione)"
-                Cmd.Parameters.Add(New SqlParameter("@id", vId))
-                Cmd.Parameters.Add(New SqlParameter("@filename", NewFileName))
-                Cmd.Parameters.Add(New SqlParameter("@content", Fichierstream))
-                Cmd.Parameters.Add(New SqlParameter("@tipo", vTipo))
-                Cmd.Parameters.Add(New SqlParameter("@estensione", vEstenzione))
-                Cmd.ExecuteNonQuery()
-                connFILESTORAGE.Close()
-
-                ' Reloads the inserted row so the properties reflect what was stored.
-                Locate(vId)
-            Catch ex As Exception
-                connFILESTORAGE.Close()
-                Return False
-            End Try
-
-        End If
+            ' Reloads the inserted row so the properties reflect what was stored.
+            Locate(vId)
+        Catch ex As Exception
+            connFILESTORAGE.Close()
+            Return False
+        End Try
 
 
         ' In cloud mode nothing is written to the local attachments folder.

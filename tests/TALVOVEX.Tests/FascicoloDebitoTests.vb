@@ -186,10 +186,17 @@ Public Class FascicoloDebitoTests
         Assert.Equal(Date.Today, CDate(Valore("SELECT DATA_ANALISI_DEBITO FROM TD_AZIENDE WHERE ID=11")).Date)
     End Sub
 
-    ' C8 in "Analisi del debito": an attachment without description is refused, then added; a second one;
-    ' viewed; one deleted; Registra lists the one left in D_DEBITO.D_ALLEGATI.
-    <Fact>
-    Public Sub AnalisiDebito_AllegatiAggiungiVisualizzaElimina()
+    ' C8 in "Analisi del debito", attachments in the database (cloud) or in the local folder: an attachment
+    ' without description is refused, then added; a second one; viewed; one deleted; Registra lists the one
+    ' left in D_DEBITO.D_ALLEGATI.
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub AnalisiDebito_AllegatiAggiungiVisualizzaElimina(cloud As Boolean)
+        xAllegatiCloud = cloud
+        ' Local mode copies into the folders beside the program and overwrites nothing: earlier tests left files
+        ' there under the names that this fresh database gives again.
+        For Each vecchio In {"cache", "ALLEGATI"}.SelectMany(Function(c) Directory.GetFiles(Path.Combine(Application.StartupPath, c)))
+            IO.File.Delete(vecchio)
+        Next
         Dim bilancio = File("bilancio.pdf", "Bilancio 2024")
         Dim visura = File("visura.txt", "Visura camerale")
         Dim passi As New List(Of List(Of String))
