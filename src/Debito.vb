@@ -308,8 +308,7 @@ Module ModuloZip
             ' Crea il file ZIP dalla cartella specificata
             System.IO.Compression.ZipFile.CreateFromDirectory(sourceDirectory, zipFilePath)
         Catch ex As Exception
-            Console.WriteLine("Si è verificato un errore durante la creazione del file ZIP:")
-            Console.WriteLine(ex.Message)
+            MsgBox("Si è verificato un errore durante la creazione del file ZIP:" & vbCrLf & ex.Message, vbCritical, cApplicationName)
         End Try
     End Sub
     Public Sub SvuotaCartella(vPercorso As String)
@@ -372,7 +371,7 @@ WHERE        (dbo.D_ALLEGATI_DEBITO.ID_D_VERSIONE = " & vIdFascicolo.ToString & 
             Process.Start("explorer.exe", vCartella)
         Else
             ' La cartella non esiste
-            Console.WriteLine("La cartella non esiste", vbCritical, cApplicationName)
+            MsgBox("La cartella non esiste", vbCritical, cApplicationName)
         End If
     End Sub
     Public Sub ApriFile(vFile As String)
@@ -381,7 +380,7 @@ WHERE        (dbo.D_ALLEGATI_DEBITO.ID_D_VERSIONE = " & vIdFascicolo.ToString & 
             Process.Start("explorer.exe", vFile)
         Else
             ' Il file non esiste
-            Console.WriteLine("Errore nell'apertura del file", vbCritical, cApplicationName)
+            MsgBox("Errore nell'apertura del file", vbCritical, cApplicationName)
         End If
     End Sub
 

@@ -145,7 +145,7 @@ Public Class FascicoloAziendaTests
         Assert.Equal({"Fascicolo 2025 rev.1", 1S, "Bilancio approvato"}, fascicolo.ItemArray)
     End Sub
 
-    ' C18: "Contabilità" and "Controllo di Gestione" open their model folders in the shell; a missing folder opens nothing.
+    ' C18: "Contabilità" and "Controllo di Gestione" open their model folders in the shell; a missing folder opens nothing and says so.
     <Fact>
     Public Sub CartelleModelli()
         Dim modelli = Path.Combine(Application.StartupPath, "MODELLI")
@@ -156,11 +156,12 @@ Public Class FascicoloAziendaTests
         Dim log = LunghezzaLog()
         Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
             PremiNelRibbon(avvio, avvio.BarButtonItem4)
+            risposte.Poi(Sub(f) RispostaDialoghi.Premi(f, "OK"))    ' La cartella non esiste
             PremiNelRibbon(avvio, avvio.BarButtonItem6)
             PremiNelRibbon(avvio, avvio.BarButtonItem2)
             PremiNelRibbon(avvio, avvio.BarButtonItem3)
             risposte.Verifica()
-            Assert.Empty(risposte.Messaggi)
+            Assert.Equal({"La cartella non esiste"}, risposte.Messaggi)
         End Using
         Dim aperte = AttendiShell(log, "MODELLI", 2)
         Assert.Equal(2, aperte.Length)
