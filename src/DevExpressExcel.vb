@@ -16,9 +16,13 @@ Public Class DevExpressExcel
 
     Public Function OffCell(ByVal vCell As String) As String
 
-        ' Shifts only the first letter by OffSet: "B7" with OffSet 2 gives "D7", and "AB3" with
-        ' OffSet 1 gives "BB3".
-        OffCell = Chr(Asc(Mid(vCell, 1, 1)) + vOffSet) & Mid(vCell, 2, Len(vCell) - 1)
+        ' Shifts the column by OffSet: "B7" with OffSet 2 gives "D7", and "Z3" with
+        ' OffSet 1 gives "AA3".
+        Dim n As Integer = 1
+        Do While n < Len(vCell) AndAlso Char.IsLetter(vCell(n))
+            n += 1
+        Loop
+        OffCell = ConvertToLetter(ConvertToNumber(Left(vCell, n)) + vOffSet) & Mid(vCell, n + 1)
 
     End Function
     Public Property OffSet As Short
@@ -116,6 +120,7 @@ Public Class DevExpressExcel
     Public Function CancellaContenutoCelle(ByVal vRange As String) As Boolean
 
         DevExpress.Spreadsheet.RangeExtensions.ClearContents(xWorkSheet(vRange))
+        CancellaContenutoCelle = True
 
     End Function
 
