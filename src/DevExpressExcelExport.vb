@@ -23,9 +23,9 @@ Public Class DevExpressExcelExport
         Dim iRemainder As Integer
         Dim xVal As String = ""
 
-        ' For 28: Int(28/27)=1, 28-26=2, giving "AB". For 26: 0 and 26, giving "Z". For 27: 1 and
+        ' For 28: Int(27/26)=1, 28-26=2, giving "AB". For 26: 0 and 26, giving "Z". For 27: 1 and
         ' 1, giving "AA".
-        iAlpha = Int(iCol / 27)
+        iAlpha = Int((iCol - 1) / 26)
         iRemainder = iCol - (iAlpha * 26)
 
         If iAlpha > 0 Then
@@ -90,7 +90,11 @@ Public Class DevExpressExcelExport
 
     Public Function OffCell(ByVal vCell As String) As String
 
-        OffCell = Chr(Asc(Mid(vCell, 1, 1)) + vOffSet) & Mid(vCell, 2, Len(vCell) - 1)
+        Dim n As Integer = 1
+        Do While n < Len(vCell) AndAlso Char.IsLetter(vCell(n))
+            n += 1
+        Loop
+        OffCell = ConvertToLetter(xcl.ConvertToNumber(Left(vCell, n)) + vOffSet) & Mid(vCell, n + 1)
 
     End Function
 
@@ -132,8 +136,8 @@ Public Class DevExpressExcelExport
         cell = wrksht.Cells(vdata)
 
         cell.Value = vvalue
-        ' Every call opens a message box and waits until the user dismisses it.
-        MsgBox(cell.Value.TextValue)
+        ' Every call writes the cell text to the debug output.
+        System.Diagnostics.Debug.WriteLine(cell.Value.TextValue)
         ScriviTesto = True
 
     End Function
