@@ -44,12 +44,12 @@ Module FunzionidiBase
         Try
             myDataAdapter.Fill(vDataset, vNomeTabella)
         Catch ex As Exception
-
+            Throw
+        Finally
+            'chiudo la connessione e cancello il data adapter
+            myDataAdapter.Dispose()
+            Connection.Close()
         End Try
-
-        'chiudo la connessione e cancello il data adapter
-        myDataAdapter.Dispose()
-        Connection.Close()
     End Sub
 
     Friend Function EseguiStoredPulisciBudget(ByVal vIdBudget As Long) As Boolean
@@ -86,7 +86,7 @@ Module FunzionidiBase
                 SqlDataAdapter.Fill(vTabella)
             End Using
         Catch ex As Exception
-
+            Throw
         Finally
             'chiudo la connessione
             Connection.Close()
@@ -108,15 +108,17 @@ Module FunzionidiBase
         'Creo il comando che reperisce le varie tabelle
         Dim myCmd As New SqlCommand(vSql, Connection)
 
-        'Creo un datareader e Lo eseguo in modalità SingleRow in quanto
-        'mi aspetto solo 1 record
-        Dim myDR As SqlDataReader = myCmd.ExecuteReader(CommandBehavior.SingleRow)
+        Try
+            'Creo un datareader e Lo eseguo in modalità SingleRow in quanto
+            'mi aspetto solo 1 record
+            Dim myDR As SqlDataReader = myCmd.ExecuteReader(CommandBehavior.SingleRow)
 
-        'leggo il record appena ricevuto
-        myDR.Read()
-        Ris = myDR("totrec")
-
-        Connection.Close()
+            'leggo il record appena ricevuto
+            myDR.Read()
+            Ris = myDR("totrec")
+        Finally
+            Connection.Close()
+        End Try
 
         Return Ris
 
@@ -142,10 +144,10 @@ Module FunzionidiBase
             Ris = myDR("totrec")
 
         Catch ex As Exception
-            Ris = 0
+            Throw
+        Finally
+            Connection.Close()
         End Try
-
-        Connection.Close()
 
         Return Ris
 
@@ -370,7 +372,7 @@ Module FunzionidiBase
 
         Try
             RiempiDataTable(vTabella, vSql)
-            If vTabella.Rows.Count > 0 Then
+            If vTabella.Columns.Count > 0 Then
                 Return True
             Else
                 Return False
