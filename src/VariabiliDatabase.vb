@@ -56,6 +56,7 @@ Module VariabiliDatabase
         cmd.Connection = Connection
 
         Connection.Open()
+        Try
 
         Using dr As SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleResult)
 
@@ -72,7 +73,9 @@ Module VariabiliDatabase
 
         End Using
 
-        Connection.Close()
+        Finally
+            Connection.Close()
+        End Try
         cmd.Dispose()
 
         GetNextId = nextid
@@ -88,8 +91,11 @@ Module VariabiliDatabase
         cmd.Connection = Connection
 
         Connection.Open()
-        cmd.ExecuteNonQuery()
-        Connection.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            Connection.Close()
+        End Try
         cmd.Dispose()
 
         Return True
@@ -106,8 +112,11 @@ Module VariabiliDatabase
         cmd.Connection = Connection
 
         Connection.Open()
-        cmd.ExecuteNonQuery()
-        Connection.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            Connection.Close()
+        End Try
         cmd.Dispose()
 
         Return True
