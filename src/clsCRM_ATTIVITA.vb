@@ -231,6 +231,8 @@ Public Class clsCRM_ATTIVITA
         Catch ex As Exception
             ' Registra returns nothing, so this message box is the only report of a failed update.
             MessageBox.Show(ex.Message.ToString(), "Error Messag")
+        Finally
+            connCRM_ATTIVITA.Close()
         End Try
     End Sub
 
@@ -291,6 +293,8 @@ Public Class clsCRM_ATTIVITA
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString(), "Error Message")
             Inserisci = 0
+        Finally
+            connCRM_ATTIVITA.Close()
         End Try
     End Function
 
