@@ -181,6 +181,8 @@ Public Class clsCRM_DASHBOARD
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString(), "Error Messag")
+        Finally
+            connCRM_DASHBOARD.Close()
         End Try
     End Sub
 
@@ -237,6 +239,8 @@ Public Class clsCRM_DASHBOARD
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString(), "Error Message")
             Inserisci = 0
+        Finally
+            connCRM_DASHBOARD.Close()
         End Try
     End Function
 
