@@ -36,6 +36,7 @@ Public Class clsCRM_DIARIO
 
         ' Clearing first leaves blank fields when no row matches.
         SvuotaCampi()
+        Try
         connCRM_DIARIO.Open()
         ' At most one row is read.
         reader = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -63,7 +64,9 @@ Public Class clsCRM_DIARIO
             End Try
 
         End Using
+        Finally
         connCRM_DIARIO.Close()
+        End Try
     End Sub
 
     Public ReadOnly Property SELEZIONATO As Boolean
@@ -167,6 +170,8 @@ Public Class clsCRM_DIARIO
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString(), "Error Messag")
+        Finally
+            connCRM_DIARIO.Close()
         End Try
     End Sub
 
@@ -221,6 +226,8 @@ Public Class clsCRM_DIARIO
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString(), "Error Message")
             Inserisci = 0
+        Finally
+            connCRM_DIARIO.Close()
         End Try
     End Function
 
