@@ -21,6 +21,7 @@ Public Class clsCRM_STATUS
 		SvuotaCampi()
 
 		connCRM_STATUS.Open()
+		Try
 		' SingleRow expects at most one row for the given id.
 		Using ReadCRM_STATUS As SqlDataReader = CommandCRM_STATUS.ExecuteReader(CommandBehavior.SingleRow)
 			Try
@@ -34,7 +35,9 @@ Public Class clsCRM_STATUS
 				mvarSelezionato = False
 			End Try
 		End Using
-		connCRM_STATUS.Close()
+		Finally
+			connCRM_STATUS.Close()
+		End Try
 	End Sub
 
 	Private mvarSelezionato As Boolean = False
@@ -91,6 +94,8 @@ Public Class clsCRM_STATUS
 			connCRM_STATUS.Close()
 		Catch ex As Exception
 			MessageBox.Show(ex.Message.ToString, "Error Messag")
+		Finally
+			connCRM_STATUS.Close()
 		End Try
 	End Sub
 
@@ -141,6 +146,8 @@ Public Class clsCRM_STATUS
 		Catch ex As Exception
 			MessageBox.Show(ex.Message.ToString, "Error Message")
 			Return 0
+		Finally
+			connCRM_STATUS.Close()
 		End Try
 	End Function
 
