@@ -21,6 +21,7 @@ Public Class clsCRM_TIPOLOGIA_DIARIO
 		SvuotaCampi()
 
 		connCRM_TIPOLOGIA_DIARIO.Open()
+		Try
 		Using ReadCRM_TIPOLOGIA_DIARIO As SqlDataReader = CommandCRM_TIPOLOGIA_DIARIO.ExecuteReader(CommandBehavior.SingleRow)
 			Try
 				Do While ReadCRM_TIPOLOGIA_DIARIO.Read()
@@ -34,7 +35,9 @@ Public Class clsCRM_TIPOLOGIA_DIARIO
 				mvarSelezionato = False
 			End Try
 		End Using
-		connCRM_TIPOLOGIA_DIARIO.Close()
+		Finally
+			connCRM_TIPOLOGIA_DIARIO.Close()
+		End Try
 	End Sub
 
 	Private mvarSelezionato As Boolean = False
@@ -92,6 +95,8 @@ Public Class clsCRM_TIPOLOGIA_DIARIO
 		Catch ex As Exception
 			' Errors are shown to the user and not rethrown, so callers cannot tell a failed save.
 			MessageBox.Show(ex.Message.ToString, "Error Messag")
+		Finally
+			connCRM_TIPOLOGIA_DIARIO.Close()
 		End Try
 	End Sub
 
@@ -141,6 +146,8 @@ Public Class clsCRM_TIPOLOGIA_DIARIO
 		Catch ex As Exception
 			MessageBox.Show(ex.Message.ToString, "Error Message")
 			Return 0
+		Finally
+			connCRM_TIPOLOGIA_DIARIO.Close()
 		End Try
 	End Function
 
