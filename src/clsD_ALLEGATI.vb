@@ -23,6 +23,7 @@ Public Class clsD_ALLEGATI
         Dim cmd As New SqlClient.SqlCommand("Select * from " & mvarTableName & " where id=" & vData.ToString(), connD_ALLEGATI)
         SvuotaCampi()
         connD_ALLEGATI.Open()
+        Try
 
         ' SingleRow means the loop body runs at most once.
         Using drd As SqlClient.SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -60,7 +61,9 @@ Public Class clsD_ALLEGATI
                 mvarSelezionato = False
             End Try
         End Using
-        connD_ALLEGATI.Close()
+        Finally
+            connD_ALLEGATI.Close()
+        End Try
     End Sub
     Public ReadOnly Property SELEZIONATO() As Boolean
         Get
@@ -159,6 +162,8 @@ Public Class clsD_ALLEGATI
             ' Errors are shown to the user and not rethrown, so the caller cannot tell whether the
             ' update succeeded.
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connD_ALLEGATI.Close()
         End Try
 
     End Sub
@@ -209,6 +214,8 @@ Public Class clsD_ALLEGATI
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Inserisci = 0
+        Finally
+            connD_ALLEGATI.Close()
         End Try
     End Function
 
