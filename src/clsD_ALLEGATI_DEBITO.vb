@@ -18,6 +18,7 @@ Public Class clsD_ALLEGATI_DEBITO
         ' Open sits outside the Try, so a connection failure reaches the caller instead of
         ' clearing the record.
         connD_ALLEGATI_DEBITO.Open()
+        Try
         Using readerA As SqlClient.SqlDataReader = commandD_ALLEGATI_DEBITO.ExecuteReader(CommandBehavior.SingleRow)
             Try
                 While readerA.Read()
@@ -35,7 +36,9 @@ Public Class clsD_ALLEGATI_DEBITO
                 mvarSelezionato = False
             End Try
         End Using
-        connD_ALLEGATI_DEBITO.Close()
+        Finally
+            connD_ALLEGATI_DEBITO.Close()
+        End Try
     End Sub
     Public ReadOnly Property SELEZIONATO() As Boolean
         Get
@@ -101,9 +104,10 @@ Public Class clsD_ALLEGATI_DEBITO
         Try
             connD_ALLEGATI_DEBITO.Open()
             cmd.ExecuteNonQuery()
-            connD_ALLEGATI_DEBITO.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connD_ALLEGATI_DEBITO.Close()
         End Try
     End Sub
     Friend Function Locate(ByVal vId As Long) As Boolean
@@ -143,7 +147,6 @@ Public Class clsD_ALLEGATI_DEBITO
         Try
             connD_ALLEGATI_DEBITO.Open()
             cmd.ExecuteNonQuery()
-            connD_ALLEGATI_DEBITO.Close()
             ' ID is set only after the insert succeeds. A return of 0 signals failure, and the
             ' fields then keep their previous ID.
             mvarID = Vid
@@ -151,6 +154,8 @@ Public Class clsD_ALLEGATI_DEBITO
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Return 0
+        Finally
+            connD_ALLEGATI_DEBITO.Close()
         End Try
     End Function
 
