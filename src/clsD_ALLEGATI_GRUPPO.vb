@@ -40,6 +40,7 @@ Public Class clsD_ALLEGATI_GRUPPO
         ' Open sits outside the Try, so a connection failure reaches the caller instead of
         ' clearing the record.
         connD_ALLEGATI_GRUPPO.Open()
+        Try
         Using readerA As SqlClient.SqlDataReader = commandD_ALLEGATI_GRUPPO.ExecuteReader(CommandBehavior.SingleRow)
             Try
                 While readerA.Read()
@@ -67,7 +68,9 @@ Public Class clsD_ALLEGATI_GRUPPO
                 mvarSelezionato = False
             End Try
         End Using
-        connD_ALLEGATI_GRUPPO.Close()
+        Finally
+            connD_ALLEGATI_GRUPPO.Close()
+        End Try
     End Sub
     Public ReadOnly Property SELEZIONATO() As Boolean
         Get
@@ -235,6 +238,8 @@ Public Class clsD_ALLEGATI_GRUPPO
             ' Failures are shown to the user and not rethrown, so the caller cannot tell whether
             ' the save happened.
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connD_ALLEGATI_GRUPPO.Close()
         End Try
     End Sub
     Friend Function Locate(ByVal vId As Long) As Boolean
@@ -291,6 +296,8 @@ Public Class clsD_ALLEGATI_GRUPPO
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Return 0
+        Finally
+            connD_ALLEGATI_GRUPPO.Close()
         End Try
     End Function
 
