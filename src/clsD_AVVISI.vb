@@ -20,6 +20,7 @@ Public Class clsD_AVVISI
         ' NULL column keeps 0 instead of an old record's value.
         SvuotaCampi()
         connD_AVVISI.Open()
+        Try
         Using objdr As SqlDataReader = objComm.ExecuteReader(CommandBehavior.SingleRow)
             Try
                 Do While objdr.Read()
@@ -46,8 +47,9 @@ Public Class clsD_AVVISI
                 mvarSelezionato = False
             End Try
         End Using
-
-        connD_AVVISI.Close()
+        Finally
+            connD_AVVISI.Close()
+        End Try
 
     End Sub
 #Region "CAMPI"
@@ -151,6 +153,7 @@ Public Class clsD_AVVISI
             cmdUPD.ExecuteNonQuery()
             connD_AVVISI.Close()
         Catch ex As Exception
+            connD_AVVISI.Close()
             System.Windows.Forms.MessageBox.Show(ex.Message.ToString, "Error Message")
         End Try
 
@@ -203,6 +206,7 @@ Public Class clsD_AVVISI
             mvarID = Vid
             Return mvarID
         Catch ex As Exception
+            connD_AVVISI.Close()
             System.Windows.Forms.MessageBox.Show(ex.Message.ToString, "Error Message")
             ' A return of 0 tells callers the insert failed; the error is shown in a message box,
             ' not rethrown.
