@@ -66,7 +66,7 @@ Public Class clsD_CRISI
 
         ' Fields are reset before reading, so a NULL column keeps its reset value rather than a
         ' value from an earlier load. For example, a row with B8 = 12.50 and SCE_4 NULL gives B8 =
-        ' 12.50 and SCE_4 = True. If no row matches, ID stays 0 and SELEZIONATO stays False.
+        ' 12.50 and SCE_4 = False. If no row matches, ID stays 0 and SELEZIONATO stays False.
         SvuotaCampi()
 
         ' Open sits outside the Try, so a connection failure reaches the caller instead of being
@@ -74,7 +74,12 @@ Public Class clsD_CRISI
         connD_CRISI.Open()
         ' SingleRow lets the loop run at most once. ID is unique in the WHERE clause, so no other
         ' row could be expected.
-        dataReader = sqlCmd.ExecuteReader(CommandBehavior.SingleRow)
+        Try
+            dataReader = sqlCmd.ExecuteReader(CommandBehavior.SingleRow)
+        Catch
+            connD_CRISI.Close()
+            Throw
+        End Try
 
         Using dataReader
             Try
@@ -193,8 +198,8 @@ Public Class clsD_CRISI
     End Property
 
     ''' <summary>
-    ''' After a reset or a load where this column is NULL, this reads True. On a new instance that
-    ''' was never reset, it reads False.
+    ''' After a reset or a load where this column is NULL, this reads False, as it does on a new
+    ''' instance that was never reset.
     ''' </summary>
     Property SCI_1() As Boolean
         Get
@@ -548,40 +553,39 @@ Public Class clsD_CRISI
         mvarB8 = 0
         mvarC8 = 0
         mvarC10 = 0
-        ' Every yes/no indicator is reset to True, not False, while the field declarations start
-        ' at False. A new instance therefore reads False until the first reset, and every load,
-        ' Locate miss or Elimina leaves the indicators True.
-        mvarSCI_1 = True
+        ' Every yes/no indicator is reset to False, matching the field declarations, so a new
+        ' instance and every load, Locate miss or Elimina leave the indicators False.
+        mvarSCI_1 = False
         mvarB21 = 0
         mvarC21 = 0
-        mvarSCI_2 = True
+        mvarSCI_2 = False
         mvarB38 = 0
         mvarC38 = 0
         mvarD38 = 0
         mvarE38 = 0
         mvarF38 = 0
-        mvarSCI_3 = True
+        mvarSCI_3 = False
         mvarB50 = 0
         mvarC50 = 0
         mvarD50 = 0
-        mvarSCE_1 = True
+        mvarSCE_1 = False
         mvarB51 = 0
-        mvarSCE_2 = True
+        mvarSCE_2 = False
         mvarB54 = 0
-        mvarSCE_3 = True
+        mvarSCE_3 = False
         mvarB64 = 0
         mvarC64 = 0
         mvarD64 = 0
         mvarE64 = 0
-        mvarSCE_4 = True
-        mvarSCE_5 = True
-        mvarSCE_6 = True
+        mvarSCE_4 = False
+        mvarSCE_5 = False
+        mvarSCE_6 = False
         mvarB75 = 0
         mvarC75 = 0
         mvarD75 = 0
-        mvarSCE_7 = True
-        mvarSCE_8 = True
-        mvarSCE_9 = True
+        mvarSCE_7 = False
+        mvarSCE_8 = False
+        mvarSCE_9 = False
         mvarSelezionato = False
 
     End Sub
@@ -648,6 +652,7 @@ Public Class clsD_CRISI
             cmd.ExecuteNonQuery()
             connD_CRISI.Close()
         Catch ex As Exception
+            connD_CRISI.Close()
             MessageBox.Show(ex.Message.ToString, "Error Messag")
         End Try
     End Sub
@@ -697,7 +702,7 @@ Public Class clsD_CRISI
             .CommandType = CommandType.Text
             .CommandText = strSql
             ' Inserts the current field values. Right after SvuotaCampi, that means every amount
-            ' is 0 and every indicator is True.
+            ' is 0 and every indicator is False.
             .Parameters.AddWithValue("@colID", Vid)
             .Parameters.AddWithValue("@colID_D_VERSIONE", mvarID_D_VERSIONE)
             .Parameters.AddWithValue("@colB8", mvarB8)
@@ -745,6 +750,7 @@ Public Class clsD_CRISI
             mvarID = Vid
             Inserisci = mvarID
         Catch ex As Exception
+            connD_CRISI.Close()
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Inserisci = 0
         End Try
@@ -762,7 +768,7 @@ Public Class clsD_CRISI
 
             EliminaRecord(mvarTableName, CurrentId)
             ' After deletion the in-memory record is reset, so ID becomes 0, indicators become
-            ' True and SELEZIONATO becomes False.
+            ' False and SELEZIONATO becomes False.
             SvuotaCampi()
 
         End If
@@ -804,7 +810,12 @@ Public Class clsD_CRISI
         connD_CRISI.Open()
         ' SingleRow loads at most one row. If several assessments share this version, the query
         ' has no ORDER BY, so which one is loaded is not fixed.
-        dataReader = sqlCmd.ExecuteReader(CommandBehavior.SingleRow)
+        Try
+            dataReader = sqlCmd.ExecuteReader(CommandBehavior.SingleRow)
+        Catch
+            connD_CRISI.Close()
+            Throw
+        End Try
 
         Using dataReader
             Try
