@@ -35,6 +35,7 @@ Public Class clsD_DEBITO
         ' of ending up as 0 or "". A missing row likewise leaves everything empty and SELEZIONATO
         ' False.
         Call SvuotaCampi()
+        Try
         connD_DEBITO.Open()
 
         ' SingleRow asks for at most one row, so the loop body runs at most once. With no matching
@@ -111,7 +112,9 @@ Public Class clsD_DEBITO
 
         End Using
 
-        connD_DEBITO.Close()
+        Finally
+            connD_DEBITO.Close()
+        End Try
 
     End Sub
 
@@ -810,6 +813,8 @@ Public Class clsD_DEBITO
             ' The error is shown to the user and not rethrown, so the caller cannot tell whether
             ' the update took place.
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connD_DEBITO.Close()
         End Try
 
     End Sub
@@ -926,6 +931,8 @@ Public Class clsD_DEBITO
             ' 0 is the failure signal; callers should test for it before using the result as an
             ' id.
             Inserisci = 0
+        Finally
+            connD_DEBITO.Close()
         End Try
 
     End Function
@@ -955,6 +962,7 @@ Public Class clsD_DEBITO
         ' several rows for one version and no ORDER BY, which one is loaded is not fixed.
         Dim CmdRecord As New SqlClient.SqlCommand("Select * from " & mvarTableName & " where ID_D_VERSIONE=" & vData.ToString, connD_DEBITO)
         Call SvuotaCampi()
+        Try
         connD_DEBITO.Open()
         Using rec As SqlClient.SqlDataReader = CmdRecord.ExecuteReader(CommandBehavior.SingleRow)
 
@@ -1019,7 +1027,9 @@ Public Class clsD_DEBITO
 
         End Using
 
-        connD_DEBITO.Close()
+        Finally
+            connD_DEBITO.Close()
+        End Try
 
     End Sub
     '----------------------------------------------------------------------
