@@ -45,6 +45,7 @@ Public Class clsD_DOMANDE
         SvuotaCampi()
 
         connD_DOMANDE.Open()
+        Try
         ' SingleRow limits the read to at most one row, so the loop body runs once or not at all.
         Using dr As SqlClient.SqlDataReader = myCommand.ExecuteReader(CommandBehavior.SingleRow)
 
@@ -122,9 +123,12 @@ Public Class clsD_DOMANDE
             Catch ex As Exception
                 SvuotaCampi()
                 mvarSelezionato = False
+                Throw
             End Try
         End Using
-        connD_DOMANDE.Close()
+        Finally
+            connD_DOMANDE.Close()
+        End Try
     End Sub
     Public ReadOnly Property SELEZIONATO As Boolean
         Get
@@ -402,20 +406,21 @@ Public Class clsD_DOMANDE
 		Try
 			connD_DOMANDE.Open()
 			update_cmd.ExecuteNonQuery()
-			connD_DOMANDE.Close()
 		Catch ex As Exception
 			' Errors are shown to the user and not rethrown, so callers cannot tell whether the
 			' update happened.
 			MessageBox.Show(ex.Message.ToString, "Error Messag")
+		Finally
+			connD_DOMANDE.Close()
 		End Try
 	End Sub
 
 
 	Friend Function Locate(vId As Long) As Boolean
 		ConnettiDati(vId)
-        ' Success is judged by whether the loaded ID equals the requested one. On a miss,
+        ' Success is judged by whether a row was read and its ID equals the requested one. On a miss,
         ' CurrentId is reset to 0 and all fields are cleared.
-        If mvarID = vId Then
+        If mvarSelezionato AndAlso mvarID = vId Then
             CurrentId = vId
             Return True
         Else
@@ -471,7 +476,6 @@ Public Class clsD_DOMANDE
 		Try
 			connD_DOMANDE.Open()
 			Ins_cmd.ExecuteNonQuery()
-			connD_DOMANDE.Close()
 			' mvarID changes only after the insert succeeds. On failure the previous ID stays and
 			' 0 is returned.
 			mvarID = Vid
@@ -480,6 +484,8 @@ Public Class clsD_DOMANDE
 			' Errors are shown to the user and 0 is returned instead of an ID.
 			System.Windows.Forms.MessageBox.Show(ex.Message.ToString, "Error Message")
 			Inserisci = 0
+		Finally
+			connD_DOMANDE.Close()
 		End Try
 	End Function
 
@@ -568,9 +574,10 @@ Public Class clsD_DOMANDE
 			Try
 				connD_DOMANDE.Open()
 				update_cmd.ExecuteNonQuery()
-				connD_DOMANDE.Close()
 			Catch ex As Exception
 				MessageBox.Show(ex.Message.ToString, "Error Message")
+			Finally
+				connD_DOMANDE.Close()
 			End Try
 		End If
 	End Sub
