@@ -50,6 +50,7 @@ Public Class clsD_GRUPPI
         SvuotaCampi()
 
         connD_GRUPPI.Open()
+        Try
 
         ' At most one row is expected. The loop body therefore runs once or not at all.
         Using rdr As SqlDataReader = cmdD_GRUPPI.ExecuteReader(CommandBehavior.SingleRow)
@@ -90,7 +91,9 @@ Public Class clsD_GRUPPI
                 mvarSelezionato = False
             End Try
         End Using
-        connD_GRUPPI.Close()
+        Finally
+            connD_GRUPPI.Close()
+        End Try
     End Sub
 
 
@@ -349,6 +352,7 @@ Public Class clsD_GRUPPI
             sqlCMD.ExecuteNonQuery()
             connD_GRUPPI.Close()
         Catch ex As System.Exception
+            connD_GRUPPI.Close()
             MessageBox.Show(ex.Message.ToString, "Error Messag")
         End Try
 
@@ -419,6 +423,7 @@ Public Class clsD_GRUPPI
             mvarID = Vid
             Return mvarID
         Catch ex As System.Exception
+            connD_GRUPPI.Close()
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Return 0
         End Try
