@@ -23,6 +23,7 @@ Public Class clsD_SEZIONI
         ' default and SELEZIONATO stays False.
         SvuotaCampi()
         connD_SEZIONI.Open()
+        Try
 
         Using reader As SqlClient.SqlDataReader = comm.ExecuteReader(CommandBehavior.SingleRow)
             Try
@@ -43,7 +44,9 @@ Public Class clsD_SEZIONI
                 mvarSelezionato = False
             End Try
         End Using
-        connD_SEZIONI.Close()
+        Finally
+            connD_SEZIONI.Close()
+        End Try
     End Sub
     Public ReadOnly Property SELEZIONATO As Boolean
         Get
@@ -152,13 +155,15 @@ Public Class clsD_SEZIONI
         Catch ex As Exception
 
             MessageBox.Show(ex.Message.ToString(), "Error Messag")
+        Finally
+            connD_SEZIONI.Close()
         End Try
     End Sub
     Friend Function Locate(vId As Long) As Boolean
         ConnettiDati(vId)
-        ' After ConnettiDati, mvarID equals vId only when the row was found, because a missing row
-        ' leaves it at 0.
-        If mvarID = vId Then
+        ' After ConnettiDati, SELEZIONATO is True and mvarID equals vId only when the row was found,
+        ' because a missing row leaves SELEZIONATO False.
+        If mvarSelezionato AndAlso mvarID = vId Then
             CurrentId = vId
             Locate = True
         Else
@@ -206,6 +211,8 @@ Public Class clsD_SEZIONI
             MessageBox.Show(ex.Message.ToString(), "Error Message")
             ' A return of 0 signals failure, so callers must check it before using the ID.
             Inserisci = 0
+        Finally
+            connD_SEZIONI.Close()
         End Try
 
     End Function
