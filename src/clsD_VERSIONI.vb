@@ -34,6 +34,7 @@ Public Class clsD_VERSIONI
         ' SELEZIONATO False. NULL columns also keep the defaults: 0, empty string, False or
         ' 1/1/1900.
         Me.SvuotaCampi()
+        Try
         connD_VERSIONI.Open()
         Using reader As SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
             Try
@@ -64,7 +65,9 @@ Public Class clsD_VERSIONI
                 mvarSelezionato = False
             End Try
         End Using
-        connD_VERSIONI.Close()
+        Finally
+            connD_VERSIONI.Close()
+        End Try
     End Sub
     Public ReadOnly Property SELEZIONATO() As Boolean
         Get
@@ -263,6 +266,8 @@ Public Class clsD_VERSIONI
             ' Errors are shown in a message box and not rethrown, so callers get no failure
             ' signal.
             MessageBox.Show(ex.Message.ToString(), "Error Messag")
+        Finally
+            connD_VERSIONI.Close()
         End Try
     End Sub
 
@@ -322,6 +327,8 @@ Public Class clsD_VERSIONI
             ' Nothing converts to 0 for a Long, so 0 means the insert failed. mvarID keeps its
             ' previous value in that case.
             Return Nothing
+        Finally
+            connD_VERSIONI.Close()
         End Try
     End Function
 
