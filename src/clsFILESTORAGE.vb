@@ -23,7 +23,7 @@ Public Class clsFILESTORAGE
         cmd.Parameters.AddWithValue("@id", vData)
         SvuotaCampi()
         connFILESTORAGE.Open()
-
+        Try
         Using drd As SqlClient.SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
             Try
                 While drd.Read()
@@ -37,9 +37,12 @@ Public Class clsFILESTORAGE
             Catch ex As Exception
                 SvuotaCampi()
                 mvarSelezionato = False
+                Throw
             End Try
         End Using
-        connFILESTORAGE.Close()
+        Finally
+            connFILESTORAGE.Close()
+        End Try
     End Sub
     Public ReadOnly Property SELEZIONATO() As Boolean
         Get
@@ -168,9 +171,11 @@ Public Class clsFILESTORAGE
             End Try
         End If
 
-        ' Strips the leading dot, so ".pdf" becomes "pdf". A file with no extension gives a length
-        ' of -1, and Right throws.
-        vEstenzione = Right(vEstenzione, Len(vEstenzione) - 1)
+        ' Strips the leading dot, so ".pdf" becomes "pdf". A file with no extension keeps an empty
+        ' extension.
+        If Len(vEstenzione) > 0 Then
+            vEstenzione = Right(vEstenzione, Len(vEstenzione) - 1)
+        End If
         Dim Allegato() As Byte = File.ReadAllBytes(vFile)
 
         ' The row is recorded in both modes, so that Locate finds a local file again: only the
