@@ -27,6 +27,7 @@ Public Class clsLICENZE_HWID
         ' Clearing first means an id with no row leaves the default values and SELEZIONATO False.
         SvuotaCampi()
         connLICENZE_HWID.Open()
+        Try
         Using DR As SqlDataReader = sqlComm.ExecuteReader(CommandBehavior.SingleRow)
             ' A failure on any column clears all fields, so a partly read row is never left
             ' selected.
@@ -46,8 +47,9 @@ Public Class clsLICENZE_HWID
                 mvarSelezionato = False
             End Try
         End Using
-
-        connLICENZE_HWID.Close()
+        Finally
+            connLICENZE_HWID.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Returns the ID of a binding for this HWID and IDCODE that has AGGIORNAMENTO set. If several
@@ -175,6 +177,8 @@ Public Class clsLICENZE_HWID
 
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connLICENZE_HWID.Close()
         End Try
 
     End Sub
@@ -231,6 +235,8 @@ Public Class clsLICENZE_HWID
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Inserisci = 0
+        Finally
+            connLICENZE_HWID.Close()
         End Try
 
     End Function
