@@ -28,6 +28,7 @@ Public Class clsMODELLI
         ' SELEZIONATO False, and ID empty; Locate relies on this.
         Call SvuotaCampi()
         connMODELLI.Open()
+        Try
         ' SingleRow fetches at most one row, so the loop body runs once at most.
         Using myReader As SqlDataReader = sqlCmd.ExecuteReader(CommandBehavior.SingleRow)
             Try
@@ -49,7 +50,9 @@ Public Class clsMODELLI
                 Me.mvarSelezionato = False
             End Try
         End Using
-        connMODELLI.Close()
+        Finally
+            connMODELLI.Close()
+        End Try
     End Sub
 
     Public ReadOnly Property SELEZIONATO() As Boolean
@@ -161,6 +164,8 @@ Public Class clsMODELLI
             connMODELLI.Close()
         Catch EX As Exception
             MessageBox.Show(EX.Message.ToString(), "Error Messag")
+        Finally
+            connMODELLI.Close()
         End Try
     End Sub
 
@@ -209,6 +214,8 @@ Public Class clsMODELLI
             ' On failure this returns "0", the integer converted to the String return type. A
             ' caller of Nuovo therefore gets "" on cancel and "0" on a failed insert.
             Inserisci = 0
+        Finally
+            connMODELLI.Close()
         End Try
     End Function
 
@@ -232,12 +239,15 @@ Public Class clsMODELLI
             ' Only the flag is reset here; previously loaded field values stay as they were.
             mvarSelezionato = False
         End If
+        frmseleziona.Dispose()
     End Sub
     Friend Function Edit(Optional cId As String = "") As Boolean
         ' With no id given, editing requires a record already loaded by Locate, ConnettiDati or
         ' Seleziona.
         If cId <> "" Then
-            Call Locate(cId)
+            If Not Locate(cId) Then
+                Return False
+            End If
         Else
             If Not mvarSelezionato Then
                 Return False
