@@ -34,6 +34,7 @@ Public Class clsSISTEMA
         SvuotaCampi()
 
         connSISTEMA.Open()
+        Try
         Using dataReader As SqlClient.SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
             Try
                 While dataReader.Read()
@@ -53,7 +54,9 @@ Public Class clsSISTEMA
                 mvarSelezionato = False
             End Try
         End Using
+        Finally
         connSISTEMA.Close()
+        End Try
     End Sub
 
     Public ReadOnly Property SELEZIONATO() As Boolean
@@ -171,9 +174,10 @@ Public Class clsSISTEMA
         Try
             connSISTEMA.Open()
             cmd.ExecuteNonQuery()
-            connSISTEMA.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connSISTEMA.Close()
         End Try
     End Sub
 
@@ -245,13 +249,13 @@ Public Class clsSISTEMA
                 cmd.Parameters.Add("@INCREMENT", SqlDbType.Int)
                 cmd.Parameters.Item("@INCREMENT").Value = vIncremento
 
-                ' If the call fails, the exception is discarded and xLastId keeps its previous
-                ' value. The counter below is still reset, so later numbers continue from that
-                ' old value.
+                ' If the call fails, the connection is closed and the exception is raised to the
+                ' caller, so xLastId and the counter keep their previous values.
                 xLastId = cmd.ExecuteScalar
 
             Catch ex As Exception
-
+                VariabiliDatabase.Connection.Close()
+                Throw
             End Try
 
             VariabiliDatabase.Connection.Close()
