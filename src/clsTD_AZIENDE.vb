@@ -154,6 +154,7 @@ Public Class clsTD_AZIENDE
         ' below covers only reading the row.
         connTD_AZIENDE.Open()
         ' SingleRow fetches at most one row, so the While body runs once or not at all.
+        Try
         Using drd As SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
 
             Try
@@ -224,7 +225,9 @@ Public Class clsTD_AZIENDE
                 mvarSelezionato = False
             End Try
         End Using
-        connTD_AZIENDE.Close()
+        Finally
+            connTD_AZIENDE.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -867,6 +870,8 @@ Public Class clsTD_AZIENDE
             connTD_AZIENDE.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connTD_AZIENDE.Close()
         End Try
     End Sub
 
@@ -972,6 +977,8 @@ Public Class clsTD_AZIENDE
             MessageBox.Show(ex.Message.ToString(), "Error Message")
             ' 0 signals failure, the same value used elsewhere for "no record".
             Return 0
+        Finally
+            connTD_AZIENDE.Close()
         End Try
     End Function
 
