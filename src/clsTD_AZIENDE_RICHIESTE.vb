@@ -20,6 +20,7 @@ Public Class clsTD_AZIENDE_RICHIESTE
 		SvuotaCampi()
 
 		connTD_AZIENDE_RICHIESTE.Open()
+		Try
 		' SingleRow expects at most one row for the given id.
 		Using ReadTD_AZIENDE_RICHIESTE As SqlDataReader = CommandTD_AZIENDE_RICHIESTE.ExecuteReader(CommandBehavior.SingleRow)
 			Try
@@ -37,7 +38,9 @@ Public Class clsTD_AZIENDE_RICHIESTE
 				mvarSelezionato = False
 			End Try
 		End Using
+		Finally
 		connTD_AZIENDE_RICHIESTE.Close()
+		End Try
 	End Sub
 
 	Private mvarSelezionato As Boolean = False
@@ -149,6 +152,8 @@ Public Class clsTD_AZIENDE_RICHIESTE
 			connTD_AZIENDE_RICHIESTE.Close()
 		Catch ex As Exception
 			MessageBox.Show(ex.Message.ToString, "Error Messag")
+		Finally
+			connTD_AZIENDE_RICHIESTE.Close()
 		End Try
 	End Sub
 
@@ -203,6 +208,8 @@ Public Class clsTD_AZIENDE_RICHIESTE
 		Catch ex As Exception
 			MessageBox.Show(ex.Message.ToString, "Error Message")
 			Return 0
+		Finally
+			connTD_AZIENDE_RICHIESTE.Close()
 		End Try
 	End Function
 
