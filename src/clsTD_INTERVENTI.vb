@@ -51,6 +51,7 @@ Public Class clsTD_INTERVENTI
         SvuotaCampi()
 
         connTD_INTERVENTI.Open()
+        Try
         ' SingleRow makes the loop run at most once, even if more rows matched.
         Using Reader As SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
             Try
@@ -81,7 +82,9 @@ Public Class clsTD_INTERVENTI
                 mvarSelezionato = False
             End Try
         End Using
+        Finally
         connTD_INTERVENTI.Close()
+        End Try
     End Sub
 
     Public ReadOnly Property SELEZIONATO() As Boolean
@@ -273,6 +276,8 @@ Public Class clsTD_INTERVENTI
             connTD_INTERVENTI.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connTD_INTERVENTI.Close()
         End Try
     End Sub
 
@@ -343,6 +348,8 @@ Public Class clsTD_INTERVENTI
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Return 0
+        Finally
+            connTD_INTERVENTI.Close()
         End Try
     End Function
     ''' <summary>
