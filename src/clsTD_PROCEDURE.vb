@@ -8,6 +8,8 @@ Public Class clsTD_PROCEDURE
 
     Private CurrentId As Long = 0
 
+    Private mvarRegistrato As Boolean = False
+
     ''' <summary>
     ''' One connection per instance. Each method opens it and closes it again, so calls on the same
     ''' instance must not overlap.
@@ -27,6 +29,7 @@ Public Class clsTD_PROCEDURE
         SvuotaCampi()
 
         connTD_PROCEDURE.Open()
+        Try
 
         ' SingleRow means the loop body runs at most once.
         Using drPROCEDURA As SqlClient.SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -48,8 +51,9 @@ Public Class clsTD_PROCEDURE
             End Try
         End Using
 
-
-        connTD_PROCEDURE.Close()
+        Finally
+            connTD_PROCEDURE.Close()
+        End Try
 
     End Sub
 
@@ -123,18 +127,21 @@ Public Class clsTD_PROCEDURE
 
         End With
 
-        ' Errors only show a message and are not rethrown, so the caller cannot tell a failed save
-        ' from a good one.
+        ' Errors only show a message and are not rethrown; mvarRegistrato records whether the save
+        ' went through.
+        mvarRegistrato = False
         Try
 
             connTD_PROCEDURE.Open()
 
             cmdSave.ExecuteNonQuery()
 
-            connTD_PROCEDURE.Close()
+            mvarRegistrato = True
 
         Catch exe As Exception
             MessageBox.Show(exe.Message.ToString, "Error Messag")
+        Finally
+            connTD_PROCEDURE.Close()
         End Try
 
     End Sub
@@ -189,7 +196,6 @@ Public Class clsTD_PROCEDURE
 
             cmdIns.ExecuteNonQuery()
 
-            connTD_PROCEDURE.Close()
             mvarID = Vid
 
             Return mvarID
@@ -199,6 +205,8 @@ Public Class clsTD_PROCEDURE
 
             Return 0
 
+        Finally
+            connTD_PROCEDURE.Close()
         End Try
 
     End Function
@@ -279,6 +287,8 @@ Public Class clsTD_PROCEDURE
 
                 xid = Inserisci(xid)
 
+                If xid = 0 Then Return 0
+
                 ' Every existing user gets the new procedure, enabled or not according to the
                 ' STATUS chosen in the form.
                 InserisciProcedureUtente(xid, Abilitato)
@@ -300,7 +310,7 @@ Public Class clsTD_PROCEDURE
     ''' </summary>
     Friend Function Edit(Optional cId As Long = 0) As Boolean
         If cId > 0 Then
-            Locate(cId)
+            If Not Locate(cId) Then Return False
         ElseIf Not mvarSelezionato Then
             Return False
         End If
@@ -328,7 +338,7 @@ Public Class clsTD_PROCEDURE
 
                 Registra()
 
-                Return True
+                Return mvarRegistrato
             Else
                 Return False
             End If
