@@ -38,6 +38,7 @@ Public Class clsTD_PROFESSIONISTI
         SvuotaCampi()
 
         connTD_PROFESSIONISTI.Open()
+        Try
         Using Reader As SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
             Try
                 Do While Reader.Read
@@ -61,7 +62,9 @@ Public Class clsTD_PROFESSIONISTI
                 mvarSelezionato = False
             End Try
         End Using
-        connTD_PROFESSIONISTI.Close()
+        Finally
+            connTD_PROFESSIONISTI.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -216,9 +219,10 @@ Public Class clsTD_PROFESSIONISTI
         Try
             connTD_PROFESSIONISTI.Open()
             cmd_SQL.ExecuteNonQuery()
-            connTD_PROFESSIONISTI.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connTD_PROFESSIONISTI.Close()
         End Try
     End Sub
 
@@ -272,12 +276,13 @@ Public Class clsTD_PROFESSIONISTI
         Try
             connTD_PROFESSIONISTI.Open()
             cmd_SQL.ExecuteNonQuery()
-            connTD_PROFESSIONISTI.Close()
             mvarID = Vid
             Return mvarID
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Return 0
+        Finally
+            connTD_PROFESSIONISTI.Close()
         End Try
     End Function
     ''' <summary>
