@@ -23,6 +23,7 @@ Public Class clsTD_UTENTI
         SvuotaCampi()
 
         connTD_UTENTI.Open()
+        Try
 
         ' SingleRow means at most one user is read.
         Using drUTENTE As SqlClient.SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -55,8 +56,9 @@ Public Class clsTD_UTENTI
             End Try
         End Using
 
-
+        Finally
         connTD_UTENTI.Close()
+        End Try
 
     End Sub
 
@@ -166,6 +168,7 @@ Public Class clsTD_UTENTI
         mvarSelezionato = False
 
     End Sub
+    Private mvarRegistraOk As Boolean = False
     Public Sub Registra()
 
         Dim pSQL As String = String.Empty
@@ -201,16 +204,19 @@ Public Class clsTD_UTENTI
 
         End With
 
+        mvarRegistraOk = False
         Try
 
             connTD_UTENTI.Open()
 
             cmdSave.ExecuteNonQuery()
 
-            connTD_UTENTI.Close()
+            mvarRegistraOk = True
 
         Catch exe As Exception
             MessageBox.Show(exe.Message.ToString, "Error Messag")
+        Finally
+            connTD_UTENTI.Close()
         End Try
 
     End Sub
@@ -270,7 +276,6 @@ Public Class clsTD_UTENTI
 
             cmdIns.ExecuteNonQuery()
 
-            connTD_UTENTI.Close()
             mvarID = Vid
 
             Return mvarID
@@ -280,6 +285,8 @@ Public Class clsTD_UTENTI
 
             Return 0
 
+        Finally
+            connTD_UTENTI.Close()
         End Try
 
     End Function
@@ -296,7 +303,7 @@ Public Class clsTD_UTENTI
     End Sub
     Friend Function Edit(Optional cId As Long = 0) As Boolean
         If cId > 0 Then
-            Locate(cId)
+            If Not Locate(cId) Then Return False
         ElseIf Not mvarSelezionato Then
             Return False
         End If
@@ -341,7 +348,7 @@ Public Class clsTD_UTENTI
 
                 Registra()
 
-                Return True
+                Return mvarRegistraOk
             Else
                 Return False
             End If
@@ -385,7 +392,10 @@ Public Class clsTD_UTENTI
 
                 ' The same xid is used for the insert, so the user row matches the permission rows
                 ' already created.
-                xid = Inserisci(xid)
+                If Inserisci(xid) = 0 Then
+                    Procedure.EliminaProcedureUtente(xid)
+                    Return 0
+                End If
 
                 Return xid
             Else
@@ -399,7 +409,7 @@ Public Class clsTD_UTENTI
     End Function
 
     Public Sub Seleziona(Optional vIdPrecedente As Long = 0)
-        Dim F As New frmSelezionaUtenti()
+        Using F As New frmSelezionaUtenti()
 
         F.ShowDialog()
 
@@ -410,6 +420,7 @@ Public Class clsTD_UTENTI
         Else
             mvarSelezionato = False
         End If
+        End Using
     End Sub
 
     Friend Function CambiaPassword(Optional cid As Long = 0) As Boolean
@@ -434,7 +445,7 @@ Public Class clsTD_UTENTI
             Registra()
 
         End Using
-        Return True
+        Return mvarRegistraOk
     End Function
 
     ''' <summary>
