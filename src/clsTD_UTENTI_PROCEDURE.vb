@@ -17,6 +17,7 @@ Public Class clsTD_UTENTI_PROCEDURE
         ' SELEZIONATO False.
         SvuotaCampi()
         connTD_UTENTI_PROCEDURE.Open()
+        Try
 
         ' SingleRow returns at most one row, so the loop body runs at most once.
         Using callBackReader As SqlDataReader = command.ExecuteReader(CommandBehavior.SingleRow)
@@ -39,7 +40,9 @@ Public Class clsTD_UTENTI_PROCEDURE
 
         End Using
 
-        connTD_UTENTI_PROCEDURE.Close()
+        Finally
+            connTD_UTENTI_PROCEDURE.Close()
+        End Try
 
     End Sub
 
@@ -146,6 +149,8 @@ Public Class clsTD_UTENTI_PROCEDURE
                 ' The error is shown and not rethrown, so the caller cannot tell the update
                 ' failed.
                 System.Windows.Forms.MessageBox.Show(ex.Message.ToString(), "Error Messag")
+            Finally
+                connTD_UTENTI_PROCEDURE.Close()
             End Try
         End With
 
@@ -200,6 +205,8 @@ Public Class clsTD_UTENTI_PROCEDURE
             Catch ex As Exception
                 System.Windows.Forms.MessageBox.Show(ex.Message.ToString(), "Error Message")
                 Inserisci = 0
+            Finally
+                connTD_UTENTI_PROCEDURE.Close()
             End Try
         End With
 
