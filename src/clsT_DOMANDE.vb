@@ -61,6 +61,7 @@ Public Class clsT_DOMANDE
         ' Open and ExecuteReader run outside the Try, so their exceptions reach the caller instead
         ' of being caught here.
         connT_DOMANDE.Open()
+        Try
 
         reader = cmdPM.ExecuteReader(CommandBehavior.SingleRow)
 
@@ -139,7 +140,9 @@ Public Class clsT_DOMANDE
 
         End Using
 
-        connT_DOMANDE.Close()
+        Finally
+            connT_DOMANDE.Close()
+        End Try
 
 
     End Sub
@@ -416,6 +419,8 @@ Public Class clsT_DOMANDE
             ' The error is only shown, not rethrown, so the caller cannot tell a failed save from
             ' a successful one.
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connT_DOMANDE.Close()
         End Try
 
 
@@ -495,6 +500,8 @@ Public Class clsT_DOMANDE
             ' Nothing converts to 0 for the Long return, so a failed insert returns 0 after the
             ' message box, and mvarID keeps its earlier value.
             Return Nothing
+        Finally
+            connT_DOMANDE.Close()
         End Try
 
     End Function
@@ -556,6 +563,7 @@ Public Class clsT_DOMANDE
         SvuotaCampi()
 
         connT_DOMANDE.Open()
+        Try
 
         ' SingleRow means the loop body runs at most once. If several questions share a group and
         ' position, only the first row returned is loaded, and the query sets no order.
@@ -628,7 +636,9 @@ Public Class clsT_DOMANDE
 
         End Using
 
-        connT_DOMANDE.Close()
+        Finally
+            connT_DOMANDE.Close()
+        End Try
     End Sub
 
 
