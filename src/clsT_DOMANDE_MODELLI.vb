@@ -34,6 +34,7 @@ Public Class clsT_DOMANDE_MODELLI
         ' SELEZIONATO False.
         SvuotaCampi()
         connT_DOMANDE_MODELLI.Open()
+        Try
         reader = sqlrc.ExecuteReader(CommandBehavior.SingleRow)
         Using (reader)
             ' Only the copying of columns is guarded. A failure there clears all fields again, so
@@ -58,7 +59,9 @@ Public Class clsT_DOMANDE_MODELLI
                 Me.mvarSelezionato = False
             End Try
         End Using
-        connT_DOMANDE_MODELLI.Close()
+        Finally
+            connT_DOMANDE_MODELLI.Close()
+        End Try
 
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
@@ -145,6 +148,8 @@ Public Class clsT_DOMANDE_MODELLI
                 ' Errors are shown to the user and not rethrown, so the caller gets no result to
                 ' check.
                 MessageBox.Show(ex.Message.ToString, "Error Messag")
+            Finally
+                connT_DOMANDE_MODELLI.Close()
             End Try
         End With
     End Sub
@@ -152,8 +157,8 @@ Public Class clsT_DOMANDE_MODELLI
     Friend Function Locate(ByVal vId As Long) As Boolean
         Locate = False
         ConnettiDati(vId)
-        ' Success is decided by the loaded ID matching the requested one.
-        If Me.mvarID = vId Then
+        ' Success is decided by a row being loaded with an ID matching the requested one.
+        If Me.mvarSelezionato AndAlso Me.mvarID = vId Then
             CurrentId = vId
             Locate = True
         Else
@@ -197,6 +202,8 @@ Public Class clsT_DOMANDE_MODELLI
             Catch ex As Exception
                 MessageBox.Show(ex.Message.ToString, "Error Message")
                 Inserisci = 0
+            Finally
+                connT_DOMANDE_MODELLI.Close()
             End Try
 
 
