@@ -47,6 +47,7 @@ Public Class clsT_GRUPPI
         ' False.
         SvuotaCampi()
         connT_GRUPPI.Open()
+        Try
         reader = sqlrc.ExecuteReader(CommandBehavior.SingleRow)
         Using (reader)
             ' Only the copying of columns is guarded. Any failure there clears all fields, so no
@@ -103,9 +104,11 @@ Public Class clsT_GRUPPI
                 Me.mvarSelezionato = False
             End Try
         End Using
+        Finally
         ' Using disposes the reader, but the connection is closed here because the reader was not
         ' opened to close it.
         connT_GRUPPI.Close()
+        End Try
 
     End Sub
     '-----------------------------------------------------------------------------------------------------------------------
@@ -312,6 +315,8 @@ Public Class clsT_GRUPPI
                 ' Errors are only shown to the user, so the caller cannot tell whether the update
                 ' ran.
                 MessageBox.Show(ex.Message.ToString, "Error Messag")
+            Finally
+                connT_GRUPPI.Close()
             End Try
         End With
     End Sub
@@ -320,7 +325,7 @@ Public Class clsT_GRUPPI
         Locate = False
         ConnettiDati(vId)
         ' Success means the loaded ID equals the requested one.
-        If Me.mvarID = vId Then
+        If Me.mvarID = vId AndAlso mvarSelezionato Then
             CurrentId = vId
             Locate = True
         Else
@@ -376,6 +381,8 @@ Public Class clsT_GRUPPI
             Catch ex As Exception
                 MessageBox.Show(ex.Message.ToString, "Error Message")
                 Inserisci = 0
+            Finally
+                connT_GRUPPI.Close()
             End Try
 
 
@@ -422,6 +429,7 @@ Public Class clsT_GRUPPI
         ' As in ConnettiDati, no match leaves ID at 0, which LocateIndice reads as not found.
         SvuotaCampi()
         connT_GRUPPI.Open()
+        Try
         reader = sqlrc.ExecuteReader(CommandBehavior.SingleRow)
         Using (reader)
             Try
@@ -473,7 +481,9 @@ Public Class clsT_GRUPPI
                 Me.mvarSelezionato = False
             End Try
         End Using
+        Finally
         connT_GRUPPI.Close()
+        End Try
 
     End Sub
 
