@@ -49,6 +49,7 @@ Public Class clsT_SEZIONI
         ' OK
         ' apro la connessione e eseguo la query
         connT_SEZIONI.Open()
+        Try
         ' SingleRow makes the reader return at most one row, so the loop body runs once or not at
         ' all. With no row the fields keep the values set by SvuotaCampi.
         Using ReadT_SEZIONI As SqlClient.SqlDataReader = cmdT_SEZIONI.ExecuteReader(CommandBehavior.SingleRow)
@@ -90,7 +91,9 @@ Public Class clsT_SEZIONI
                 mvarSelezionato = False
             End Try
         End Using
-        connT_SEZIONI.Close()
+        Finally
+            connT_SEZIONI.Close()
+        End Try
     End Sub
 
     '-------------------------------
@@ -220,6 +223,7 @@ Public Class clsT_SEZIONI
             cmd.ExecuteNonQuery()
             connT_SEZIONI.Close()
         Catch ex As Exception
+            connT_SEZIONI.Close()
             MessageBox.Show(ex.Message.ToString, "Error Messag")
         End Try
     End Sub
@@ -278,6 +282,7 @@ Public Class clsT_SEZIONI
             mvarId = Vid
             Return mvarId
         Catch ex As Exception
+            connT_SEZIONI.Close()
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Return 0
         End Try
