@@ -33,6 +33,7 @@ Public Class clsT_TIPOLOGIA_SEZIONI
         ' OK
         ' apro la connessione e eseguo la query
         connT_TIPOLOGIA_SEZIONI.Open()
+        Try
         ' SingleRow returns at most one row. With none, ID stays 0, DESCRIZIONE stays empty and
         ' SELEZIONATO stays False.
         Using ReadT_TIPOLOGIA_SEZIONI As SqlClient.SqlDataReader = cmdT_TIPOLOGIA_SEZIONI.ExecuteReader(CommandBehavior.SingleRow)
@@ -52,7 +53,9 @@ Public Class clsT_TIPOLOGIA_SEZIONI
                 mvarSelezionato = False
             End Try
         End Using
-        connT_TIPOLOGIA_SEZIONI.Close()
+        Finally
+            connT_TIPOLOGIA_SEZIONI.Close()
+        End Try
     End Sub
 
     '-------------------------------
@@ -115,6 +118,8 @@ Public Class clsT_TIPOLOGIA_SEZIONI
             connT_TIPOLOGIA_SEZIONI.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connT_TIPOLOGIA_SEZIONI.Close()
         End Try
     End Sub
 
@@ -165,6 +170,8 @@ Public Class clsT_TIPOLOGIA_SEZIONI
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Return 0
+        Finally
+            connT_TIPOLOGIA_SEZIONI.Close()
         End Try
     End Function
 
