@@ -13,7 +13,13 @@ Public Class clsT_VERSIONI
         SvuotaCampi()
         connT_VERSIONI.Open()
         ' SingleRow means the loop below runs at most once.
-        Dim readerT_VERSIONI As SqlClient.SqlDataReader = cmdT_VERSIONI.ExecuteReader(CommandBehavior.SingleRow)
+        Dim readerT_VERSIONI As SqlClient.SqlDataReader
+        Try
+            readerT_VERSIONI = cmdT_VERSIONI.ExecuteReader(CommandBehavior.SingleRow)
+        Catch
+            connT_VERSIONI.Close()
+            Throw
+        End Try
         Using readerT_VERSIONI
             ' Call Read before accessing data.
             Try
@@ -157,6 +163,7 @@ Public Class clsT_VERSIONI
             myCommand.ExecuteNonQuery()
             connT_VERSIONI.Close()
         Catch ex As Exception
+            connT_VERSIONI.Close()
             ' Errors are shown to the user and not passed on, so callers cannot tell that the save
             ' failed.
             MessageBox.Show(ex.Message.ToString, "Error Messag")
@@ -215,6 +222,7 @@ Public Class clsT_VERSIONI
             mvarID = Vid
             Inserisci = mvarID
         Catch ex As Exception
+            connT_VERSIONI.Close()
             MessageBox.Show(ex.Message.ToString, "Error Message")
             Inserisci = 0
         End Try
@@ -258,6 +266,7 @@ Public Class clsT_VERSIONI
         ' Inserisci stores the copy under a new ticket ID and points mRec.ID at it, so the next
         ' Registra writes to the copy rather than to the source row.
         aIdNuovePatent = mRec.Inserisci
+        If aIdNuovePatent = 0 Then Return 0
 
         '************************************************************************
 
