@@ -140,6 +140,8 @@ Public Class clsVERSIONE
             connVERSIONE.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString, "Error Messag")
+        Finally
+            connVERSIONE.Close()
         End Try
     End Sub
 
@@ -207,6 +209,8 @@ Public Class clsVERSIONE
             ' On failure the user sees the message and the caller gets 0 instead of an
             ' exception.
             Inserisci = 0
+        Finally
+            connVERSIONE.Close()
         End Try
     End Function
 
