@@ -209,9 +209,9 @@ FROM            dbo.CRM_ATTIVITA LEFT OUTER JOIN
 
         cm = CType(BindingContext(GridAttivita.DataSource, GridAttivita.DataMember), CurrencyManager)
         pd = cm.GetItemProperties().Item("ID")
-        ' The row index found by ID in the bound list becomes the focused row handle.
+        ' The row index found by ID in the bound list is turned into a grid row handle and focused.
         position = CType(cm.List, IBindingList).Find(pd, CObj(vid))
-        GridViewAttivita.FocusedRowHandle = position
+        GridViewAttivita.FocusedRowHandle = GridViewAttivita.GetRowHandle(position)
 
     End Sub
 

@@ -352,6 +352,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(listSourceRowIndex, fieldName)
         End Function
 
+        ''' <summary>The row handle of a data-source index: the same number, as the bound list is in the shown order.</summary>
+        Public Function GetRowHandle(listSourceRowIndex As Integer) As Integer
+            Return listSourceRowIndex
+        End Function
+
         Public Sub MoveLast()
             Dim l As IList = GridControl?.List
             If l IsNot Nothing AndAlso l.Count > 0 Then FocusedRowHandle = l.Count - 1
