@@ -80,7 +80,8 @@ WHERE        (ID_STUDIO = " & Variabili.licIdStudio.ToString & ")"
         ' while the unfinished filter is on.
         Dim r As Integer = CType(cm.List, System.ComponentModel.IBindingList).Find(pd, vid)
 
-        GridViewSezioni.FocusedRowHandle = r
+        If r < 0 Then Exit Sub
+        GridViewSezioni.FocusedRowHandle = GridViewSezioni.GetRowHandle(r)
 
     End Sub
 
