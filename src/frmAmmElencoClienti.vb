@@ -90,6 +90,7 @@ WHERE        (ID_STUDIO = " & licIdStudio.ToString & ")"
         End If
 
         Dialog.Close()
+        Dialog.Dispose()
 
     End Sub
 
@@ -110,6 +111,7 @@ WHERE        (ID_STUDIO = " & licIdStudio.ToString & ")"
 
         End If
         Dialog.Close()
+        Dialog.Dispose()
     End Sub
 
 End Class
