@@ -179,27 +179,16 @@ Public Class frmAvvio
             Dim cD As New clsVERSIONE
             cD.Locate(1)
             If cD.VER_A <> My.Application.Info.Version.Major Then
-                rMaggiore = True
-            End If
-            If cD.VER_A > My.Application.Info.Version.Major Then
+                rMaggiore = cD.VER_A > My.Application.Info.Version.Major
+            ElseIf cD.VER_B <> My.Application.Info.Version.Minor Then
+                rMaggiore = cD.VER_B > My.Application.Info.Version.Minor
+            ElseIf cD.VER_C <> My.Application.Info.Version.Build Then
+                rMaggiore = cD.VER_C > My.Application.Info.Version.Build
+            ElseIf cD.VER_D > My.Application.Info.Version.Revision Then
                 vTr = True
             End If
-            If cD.VER_B <> My.Application.Info.Version.Minor Then
-                rMaggiore = True
-            End If
-            If cD.VER_B > My.Application.Info.Version.Minor Then
+            If rMaggiore Then
                 vTr = True
-            End If
-            If cD.VER_C <> My.Application.Info.Version.Build Then
-                rMaggiore = True
-            End If
-            If cD.VER_C > My.Application.Info.Version.Build Then
-                vTr = True
-            End If
-            If cD.VER_D > My.Application.Info.Version.Revision Then
-                If Not rMaggiore Then
-                    vTr = True
-                End If
             End If
         End If
         If vTr Then

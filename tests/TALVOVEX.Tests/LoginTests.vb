@@ -45,7 +45,9 @@ Public Class LoginTests
         Assert.Equal(xAppVersion, Valore("SELECT VERSIONE FROM LICENZE WHERE ID=30"))
         Db.Esegui("INSERT INTO LICENZE_HWID (ID, IDCODE, HWID, DATA_RILASCIO, DATA_AGGIORNAMENTO, LICENZA) VALUES (31, 'ROSSI01', '" & xHardwareId & "', '2020-01-01 00:00:00', '2020-01-01 00:00:00', '')")
 
-        ' What follows the login: no message when the cloud licence, the version and the packages are in order.
+        ' What follows the login: no message when the cloud licence, the version and the packages are in order;
+        ' a published version older than this program's (0.5 against 1.0) is not offered.
+        Db.Esegui("UPDATE VERSIONE SET VER_A=0, VER_B=5 WHERE ID=1")
         Using avvio As New frmAvvio, risposte As New RispostaDialoghi
             avvio.Timer1.Enabled = False
             InizializzaProgramma()
