@@ -203,6 +203,7 @@ Partial Class frmAvvisiFascicolo
         FormatConditionRuleValue2.Appearance.ForeColor = System.Drawing.Color.Black
         FormatConditionRuleValue2.Appearance.Options.UseBackColor = True
         FormatConditionRuleValue2.Appearance.Options.UseForeColor = True
+        FormatConditionRuleValue2.Condition = DevExpress.XtraEditors.FormatCondition.Expression
         FormatConditionRuleValue2.Expression = "[TIPO]=1"
         StyleFormatCondition2.Rule = FormatConditionRuleValue2
         Me.GridViewFascicoli.FormatRules.Add(StyleFormatCondition1)
