@@ -24,7 +24,7 @@ Public Class frmAvvisiFascicolo
         ' red, 1 is yellow.
         strsql = "SELECT        TOP (100) PERCENT dbo.D_AVVISI.ID, dbo.D_AVVISI.TIPO, dbo.T_SEZIONI.DESCRIZIONE AS SEZIONE, dbo.T_GRUPPI.DESCRIZIONE AS GRUPPO
 FROM            dbo.T_SEZIONI RIGHT OUTER JOIN
-                         dbo.D_SEZIONI ON dbo.T_SEZIONI.ID = dbo.D_SEZIONI.ID_T_SEZIONE LEFT OUTER JOIN
+                         dbo.D_SEZIONI ON dbo.T_SEZIONI.ID = dbo.D_SEZIONI.ID_T_SEZIONE RIGHT OUTER JOIN
                          dbo.T_GRUPPI RIGHT OUTER JOIN
                          dbo.D_GRUPPI ON dbo.T_GRUPPI.ID = dbo.D_GRUPPI.ID_T_GRUPPO RIGHT OUTER JOIN
                          dbo.D_AVVISI ON dbo.D_GRUPPI.ID = dbo.D_AVVISI.ID_GRUPPO ON dbo.D_SEZIONI.ID = dbo.D_AVVISI.ID_SEZIONE
