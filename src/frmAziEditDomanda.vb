@@ -23,14 +23,16 @@ Public Class frmAziEditDomanda
 
     Public WriteOnly Property BLOCCA As Boolean
         Set(value As Boolean)
-            ' Any assignment, True or False, locks the answers and the save button.
-            chkRSI.Enabled = False
-            chkRNO.Enabled = False
-            chkRNA.Enabled = False
-            PannelloNote.Enabled = False
-            chkANO.Enabled = False
-            chkASI.Enabled = False
-            SimpleButton8.Enabled = False
+            ' Assigning True locks the answers and the save button; False leaves them as they are.
+            If value Then
+                chkRSI.Enabled = False
+                chkRNO.Enabled = False
+                chkRNA.Enabled = False
+                PannelloNote.Enabled = False
+                chkANO.Enabled = False
+                chkASI.Enabled = False
+                SimpleButton8.Enabled = False
+            End If
         End Set
     End Property
 
@@ -198,7 +200,7 @@ Public Class frmAziEditDomanda
         cDomanda.R_SI = chkRSI.Checked
         cDomanda.R_NO = chkRNO.Checked
         cDomanda.R_NA = chkRNA.Checked
-        ' If no box is checked, R_RISPOSTA and COMPILATO keep their stored values.
+        ' If no box is checked, R_RISPOSTA and COMPILATO are cleared.
         If chkRSI.Checked Then
             cDomanda.R_RISPOSTA = "SI"
             cDomanda.COMPILATO = True
@@ -210,6 +212,10 @@ Public Class frmAziEditDomanda
         If chkRNA.Checked Then
             cDomanda.R_RISPOSTA = "N/A"
             cDomanda.COMPILATO = True
+        End If
+        If Not (chkRSI.Checked Or chkRNO.Checked Or chkRNA.Checked) Then
+            cDomanda.R_RISPOSTA = ""
+            cDomanda.COMPILATO = False
         End If
         ' Follow-up answers are saved only for a NO with a follow-up defined; otherwise they are
         ' cleared.
