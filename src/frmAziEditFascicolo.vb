@@ -22,7 +22,7 @@ Public Class frmAziEditFascicolo
         cFascicolo.Locate(cIdFascicolo)
         cFascicolo.DESCRIZIONE = txtDescrizione.Text
         ' Convert.ToInt16 throws OverflowException above 32767, while both spin editors accept up
-        ' to 100000.
+        ' to 100000, so the save button refuses such values first.
         cFascicolo.VERSIONE = Convert.ToInt16(intVERSIONE.Value)
         cFascicolo.REVISIONE = Convert.ToInt16(intREVISIONE.Value)
         cFascicolo.ATTIVA = chkAttiva.Checked
@@ -37,6 +37,11 @@ Public Class frmAziEditFascicolo
         ' A blank or spaces-only description blocks the save.
         If Len(Trim(txtDescrizione.Text)) = 0 Then
             MsgBoxEsteso("Inserire la descrizione del fascicolo", 5)
+            Exit Sub
+        End If
+
+        If intVERSIONE.Value > Short.MaxValue OrElse intREVISIONE.Value > Short.MaxValue Then
+            MsgBoxEsteso("Versione e revisione non possono superare " & Short.MaxValue.ToString(), 5)
             Exit Sub
         End If
 
