@@ -147,9 +147,9 @@ Public Class frmAziSelezionaFascicolo
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         If Id() = 0 Then Exit Sub
         Dim myId As Long = Id()
-        ' Every flag is cleared before the chosen row is set, so afterwards at most one row has
-        ' PREDEFINITA = 1.
-        EseguiSql("UPDATE T_VERSIONI SET PREDEFINITA=0")
+        ' Every flag of this studio is cleared before the chosen row is set, so afterwards at most
+        ' one row of the studio has PREDEFINITA = 1.
+        EseguiSql("UPDATE T_VERSIONI SET PREDEFINITA=0 WHERE ID_STUDIO=" & cIdStudio.ToString)
         EseguiSql("UPDATE T_VERSIONI SET PREDEFINITA=1 WHERE ID=" & myId.ToString)
         Call AggiornaDati()
         Call PuntaRecord(myId)
