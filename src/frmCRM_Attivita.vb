@@ -29,14 +29,14 @@ Public Class frmCRM_Attivita
             ' Setting this raises chkImposta_CheckedChanged, which clears cIdStatus when
             ' unchecked, so it must come before the status below is loaded.
             chkImposta.Checked = T.SET_STATUS
-            If T.ID_STATUS > 0 Then
+            If T.SET_STATUS AndAlso T.ID_STATUS > 0 Then
                 Pannello.Visible = True
                 Dim STT As New clsCRM_STATUS
                 STT.Locate(T.ID_STATUS)
                 cIdStatus = T.ID_STATUS
                 ButtonStatus.Text = STT.DESCRIZIONE
             Else
-                Pannello.Visible = False
+                Pannello.Visible = chkImposta.Checked
             End If
             chkCompletato.Checked = T.COMPLETATA
             txtIncaricato.Text = T.INCARICATO
