@@ -562,6 +562,7 @@ Partial Class frmCliDomande
         FormatConditionRuleValue3.Appearance.ForeColor = System.Drawing.Color.White
         FormatConditionRuleValue3.Appearance.Options.UseBackColor = True
         FormatConditionRuleValue3.Appearance.Options.UseForeColor = True
+        FormatConditionRuleValue3.Condition = DevExpress.XtraEditors.FormatCondition.Expression
         FormatConditionRuleValue3.Expression = "[SCADUTO]=1"
         GridFormatRule3.Rule = FormatConditionRuleValue3
         GridFormatRule4.Column = Me.GridColumn11
