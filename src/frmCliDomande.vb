@@ -553,9 +553,9 @@ Public Class frmCliDomande
             cAlleGruppo.PREAVVISO = vModifica.PREAVVISO
             cAlleGruppo.DATA_PREAVVISO = vModifica.dtDataPreavviso.DateTime
             cAlleGruppo.GG_PREAVVISO = vModifica.intPreavviso.Value
-            If vModifica.FrequenzaAggiornamento.SelectedIndex = 0 Then cAlleGruppo.FREQUENZA_3 = True
-            If vModifica.FrequenzaAggiornamento.SelectedIndex = 1 Then cAlleGruppo.FREQUENZA_6 = True
-            If vModifica.FrequenzaAggiornamento.SelectedIndex = 2 Then cAlleGruppo.FREQUENZA_12 = True
+            cAlleGruppo.FREQUENZA_3 = (vModifica.FrequenzaAggiornamento.SelectedIndex = 0)
+            cAlleGruppo.FREQUENZA_6 = (vModifica.FrequenzaAggiornamento.SelectedIndex = 1)
+            cAlleGruppo.FREQUENZA_12 = (vModifica.FrequenzaAggiornamento.SelectedIndex = 2)
 
             cAlleGruppo.Registra()
 

@@ -257,6 +257,7 @@ Public Class QuestionarioTests
                              Dim a = DirectCast(f, frmNuovoAllegatoGruppo)
                              Assert.Equal("Visura camerale", a.txtDescrizione.Text)
                              a.txtDescrizione.Text = "Visura camerale 2025"
+                             a.FrequenzaAggiornamento.SelectedIndex = 1   ' SEMESTRALE
                              a.SimpleButton8.PerformClick()
                          End Sub)
             risposte.Poi(Sub(f) RispostaDialoghi.Premi(f, "Yes"))   ' Cancellare l'allegato selezionato ?
@@ -271,12 +272,13 @@ Public Class QuestionarioTests
         Assert.Equal({"Visura camerale", "Statuto"}, descrizioni)
         Assert.Equal({#2026-01-01#.ToString("d"), ""}, scadenze)
         Assert.Equal({#2025-12-02#.ToString("d"), ""}, preavvisi)
-        ' Editing the description keeps the reminder.
-        Assert.Equal(#2025-12-02#.ToString("d"), dopoModifica(0))
+        ' Editing keeps the reminder: 30 days before the new half-yearly expiry.
+        Assert.Equal(#2025-06-01#.ToString("d"), dopoModifica(0))
         Assert.Equal({"Visura camerale 2025"}, dopoElimina)
-        Dim resta = Tabella("SELECT G.FREQUENZA_12, A.IDENTIFICATIVO FROM D_ALLEGATI_GRUPPO G INNER JOIN D_ALLEGATI A ON A.ID = G.ID_ALLEGATO WHERE G.ID_D_GRUPPO=" & gruppo)
+        Dim resta = Tabella("SELECT G.FREQUENZA_6, G.FREQUENZA_12, A.IDENTIFICATIVO FROM D_ALLEGATI_GRUPPO G INNER JOIN D_ALLEGATI A ON A.ID = G.ID_ALLEGATO WHERE G.ID_D_GRUPPO=" & gruppo)
         Assert.Equal(1, resta.Rows.Count)
-        Assert.True(CBool(resta.Rows(0)("FREQUENZA_12")))
+        ' The edit moved it from yearly to half-yearly.
+        Assert.Equal({True, False}, {CBool(resta.Rows(0)("FREQUENZA_6")), CBool(resta.Rows(0)("FREQUENZA_12"))})
         Dim identificativo = CStr(resta.Rows(0)("IDENTIFICATIVO"))
         Assert.Equal({identificativo}, Tabella("SELECT ID FROM FILESTORAGE").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         ' Viewed: downloaded into the cache and handed to the desktop.
