@@ -100,5 +100,6 @@ Public Class frmCliNuovoFascicolo
             xT_VER.Locate(cIdModello)
             ButtonModello.Text = xT_VER.DESCRIZIONE
         End If
+        xFrm.Dispose()
     End Sub
 End Class
