@@ -150,6 +150,7 @@ Public Class frmEditDiario
         If F.Tag Is "C" Then
             Me.ID_TIPOLOGIA = F.Id()
         End If
+        F.Dispose()
     End Sub
 
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
