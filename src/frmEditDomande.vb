@@ -133,6 +133,7 @@ ORDER BY ORDINE, ID"
                 AggiornaDati()
                 PuntaRecord(vIdDomanda)
             End If
+            vFinestra.Dispose()
         End If
     End Sub
     Private Sub SimpleButton8_Click(sender As Object, e As EventArgs) Handles SimpleButton8.Click
