@@ -146,6 +146,7 @@ ORDER BY dbo.T_SEZIONI.ORDINE, dbo.T_SEZIONI.ID"
             EditSezione()
         End If
         objForm.Close()
+        objForm.Dispose()
 
 
     End Sub
