@@ -145,6 +145,7 @@ Public Class frmEdit_Modelli
             VariabiliDatabase.Connection.Close()
             MsgBox("Saved")
         Catch ex As Exception
+            If VariabiliDatabase.Connection.State = System.Data.ConnectionState.Open Then VariabiliDatabase.Connection.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -196,7 +197,7 @@ Public Class frmEdit_Modelli
 
     Public Sub Annulla()
         If cNuovo And Len(Trim(txtID.Text)) > 0 Then
-            FunzionidiBase.EseguiSql("DELETE FROM FILESTORAGE WHERE ID=N'" & Replace(txtID.Text, "'", "''") & "'")
+            FunzionidiBase.EseguiSql("DELETE FROM FILESTORAGE WHERE ID=N'" & Replace(Format(cIdStudio, "000") & "-" & txtID.Text, "'", "''") & "'")
         End If
 
 
@@ -226,7 +227,7 @@ Public Class frmEdit_Modelli
     ''' Only the stored file is removed. The MODELLI row is not touched.
     ''' </summary>
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles SimpleButton5.Click
-        FunzionidiBase.EseguiSql("DELETE FROM FILESTORAGE WHERE ID=N'" & Replace(txtID.Text, "'", "''") & "'")
+        FunzionidiBase.EseguiSql("DELETE FROM FILESTORAGE WHERE ID=N'" & Replace(If(cNuovo, Format(cIdStudio, "000") & "-" & txtID.Text, txtID.Text), "'", "''") & "'")
         MsgBox("File eliminato dal data storage", MsgBoxStyle.Critical, Variabili.cApplicationName)
     End Sub
 
@@ -262,7 +263,7 @@ Public Class frmEdit_Modelli
                 txtNOME_FILE.Text = Path.GetFileNameWithoutExtension(OpenFileDialog1.FileName)
                 ' The previous file is deleted first, so a replacement does not collide with an
                 ' existing row.
-                FunzionidiBase.EseguiSql("DELETE FROM FILESTORAGE WHERE ID=N'" & Replace(txtID.Text, "'", "''") & "'")
+                FunzionidiBase.EseguiSql("DELETE FROM FILESTORAGE WHERE ID=N'" & Replace(If(cNuovo, Format(cIdStudio, "000") & "-" & txtID.Text, txtID.Text), "'", "''") & "'")
                 Dim o As New clsFILESTORAGE
                 Dim vId As String = ""
                 ' Only new records get the office prefix. Existing IDs already carry it.
@@ -273,7 +274,7 @@ Public Class frmEdit_Modelli
                 End If
 
                 o.UploadFile(OpenFileDialog1.FileName, vId, "M", True)
-                txtID.Enabled = True
+                txtID.Enabled = False
                 cFileCaricato = True
             Catch ex As Exception
                 MsgBox("Errore nell'inserimento del file", MsgBoxStyle.Critical, Variabili.xApplicationName)

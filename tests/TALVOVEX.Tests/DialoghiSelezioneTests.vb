@@ -272,11 +272,12 @@ Public Class DialoghiSelezioneTests
         Assert.Equal(22L, CLng(Valore("SELECT ID_PROFESSIONISTA FROM TD_INTERVENTI WHERE ID=19")))
     End Sub
 
-    ' A21: a new model with its file, from "Gestione Modelli".
+    ' A21: a new model with its file, from "Gestione Modelli"; a second file chosen before Conferma replaces the first.
     <Fact>
     Public Sub Modelli_NuovoConFileDaGestioneModelli()
         Dim modelloXlsx = Path.Combine(Db.Cartella, "Schema bilancio.xlsx")
         File.WriteAllBytes(modelloXlsx, {1, 2, 3, 4})
+        File.WriteAllBytes(Path.Combine(Db.Cartella, "Schema bilancio 2025.xlsx"), {5, 6})
         xAppLicenzaStudio = True
         Dim righe As Integer
         Using avvio = ApriAvvio(), risposte As New RispostaDialoghi
@@ -296,10 +297,13 @@ Public Class DialoghiSelezioneTests
                              ' The file dialog opens in the folder of the file.
                              m.OpenFileDialog1.InitialDirectory = Db.Cartella
                              m.SimpleButton2.PerformClick()
+                             m.SimpleButton2.PerformClick()
                              m.SimpleButton8.PerformClick()
                          End Sub)
             risposte.Poi(Sub(f) RispostaDialoghi.Premi(f, "Yes"))   ' Il caricamento del file impedirà ...
             risposte.Poi(Sub(f) ScegliFile(f, "Schema bilancio.xlsx", "Open"))
+            risposte.Poi(Sub(f) RispostaDialoghi.Premi(f, "Yes"))
+            risposte.Poi(Sub(f) ScegliFile(f, "Schema bilancio 2025.xlsx", "Open"))
             PremiNelRibbon(avvio, avvio.BarButtonItem8)
             risposte.Verifica()
         End Using
@@ -307,12 +311,12 @@ Public Class DialoghiSelezioneTests
         Dim modello As New clsMODELLI
         Assert.True(modello.Locate("007-BIL"))
         Assert.Equal("Modello bilancio", modello.DESCRIZIONE)
-        Assert.Equal("Schema bilancio", modello.NOME_FILE)
+        Assert.Equal("Schema bilancio 2025", modello.NOME_FILE)
         Assert.Equal("EXCEL", modello.TIPOLOGIA)
         Assert.Equal(7L, modello.ID_STUDIO)
         Dim archivio As New clsFILESTORAGE
         Assert.True(archivio.DownloadFile("007-BIL", Path.Combine(Db.Cartella, "scaricato"), True))
-        Assert.Equal({CByte(1), CByte(2), CByte(3), CByte(4)}, File.ReadAllBytes(Path.Combine(Db.Cartella, "scaricato.xlsx")))
+        Assert.Equal({CByte(5), CByte(6)}, File.ReadAllBytes(Path.Combine(Db.Cartella, "scaricato.xlsx")))
     End Sub
 
     ' A20: a model of the library linked to a template question.
