@@ -36,6 +36,7 @@ Public Class frmInserisciIdentificativo
     End Sub
 
     Private Sub txtGuid_DoubleClick(sender As Object, e As EventArgs) Handles txtGuid.DoubleClick
+        If String.IsNullOrEmpty(txtGuid.Text) Then Exit Sub
         Clipboard.SetText(txtGuid.Text)
         MsgBox("Codice copiato negli appunti", vbOKOnly, cApplicationName)
     End Sub
