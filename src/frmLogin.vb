@@ -124,6 +124,7 @@ Public Class frmLogin
         Dim frmInfoLicenzaNuova As frmInfoLicenzaNuova = New frmInfoLicenzaNuova()
 
         frmInfoLicenzaNuova.ShowDialog()
+        frmInfoLicenzaNuova.Dispose()
     End Sub
 
     Private Sub lblVersione_Click(sender As Object, e As EventArgs) Handles lblVersione.Click
