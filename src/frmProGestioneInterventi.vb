@@ -34,7 +34,7 @@ Public Class frmProGestioneInterventi
                                "                         dbo.D_DOMANDE.A_SI, dbo.D_DOMANDE.A_COMPLETATO, dbo.D_DOMANDE.A_ID_PROFESSIONISTA, dbo.D_DOMANDE.A_INTERVENTO, dbo.D_VERSIONI.ATTIVA, dbo.D_VERSIONI.BLOCCATO, " & vbCrLf &
                                "                         dbo.TD_PROFESSIONISTI.NOMINATIVO, dbo.TD_AZIENDE.DENOMINAZIONE, dbo.T_TIPOLOGIA_SEZIONI.DESCRIZIONE AS TIPOLOGIA, dbo.T_SEZIONI.ID_TIPOLOGIA, dbo.D_SEZIONI.ID_T_SEZIONE, " & vbCrLf &
                                "                         dbo.D_DOMANDE.A_ID_INTERVENTO, dbo.TD_INTERVENTI.DATA, dbo.TD_INTERVENTI.DATA_COMPLETAMENTO, dbo.TD_INTERVENTI.COMPLETATO, dbo.TD_INTERVENTI.INVIATO_A_CLIENTE, " & vbCrLf &
-                               "                         dbo.TD_INTERVENTI.FATTURA_CLIENTE, dbo.TD_INTERVENTI.FATTURA_PROFESSIONISTA, dbo.TD_INTERVENTI.CHIUSO, dbo.TD_INTERVENTI.DURATA" & vbCrLf &
+                               "                         dbo.TD_INTERVENTI.FATTURA_CLIENTE, dbo.TD_INTERVENTI.FATTURA_PROFESSIONISTA, dbo.TD_INTERVENTI.CHIUSO, dbo.TD_INTERVENTI.DURATA, dbo.D_VERSIONI.ID_AZIENDA" & vbCrLf &
                                "FROM            dbo.TD_PROFESSIONISTI RIGHT OUTER JOIN" & vbCrLf &
                                "                         dbo.T_DOMANDE RIGHT OUTER JOIN" & vbCrLf &
                                "                         dbo.TD_INTERVENTI RIGHT OUTER JOIN" & vbCrLf &
@@ -129,7 +129,7 @@ Public Class frmProGestioneInterventi
         Dim lm As CurrencyManager = DirectCast(BindingContext(GridSezioni.DataSource, GridSezioni.DataMember), CurrencyManager)
         Dim prop As System.ComponentModel.PropertyDescriptor = lm.GetItemProperties()("ID_DOMANDA")
         id = CType(lm.List, System.ComponentModel.IBindingList).Find(prop, vid)
-        GridViewSezioni.FocusedRowHandle = id
+        If id >= 0 Then GridViewSezioni.FocusedRowHandle = GridViewSezioni.GetRowHandle(id)
     End Sub
 
 #End Region
