@@ -465,6 +465,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
             End If
         End If
 
+        mFormNew.Dispose()
     End Sub
     Private Sub SimpleButton5_Click(sender As Object, e As EventArgs) Handles cmElimina.Click
         If Id() = 0 Then Exit Sub
@@ -574,5 +575,6 @@ ORDER BY dbo.D_ALLEGATI.ID"
             End If
         End If
 
+        mFormNew.Dispose()
     End Sub
 End Class
