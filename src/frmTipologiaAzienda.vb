@@ -18,16 +18,10 @@ Public Class frmTipologiaAzienda
             ' Raised so the CheckedChanged handlers skip their unticking while a box is ticked
             ' here. A value outside 1 to 4 ticks nothing.
             cRendering = True
-            Select Case cIdTipologia
-                Case 1
-                    chkM1.Checked = True
-                Case 2
-                    chkM2.Checked = True
-                Case 3
-                    chkM3.Checked = True
-                Case 4
-                    chkM4.Checked = True
-            End Select
+            chkM1.Checked = (cIdTipologia = 1)
+            chkM2.Checked = (cIdTipologia = 2)
+            chkM3.Checked = (cIdTipologia = 3)
+            chkM4.Checked = (cIdTipologia = 4)
             cRendering = False
         End Set
     End Property
