@@ -51,9 +51,8 @@ Public Class frmUpdater
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             Try
                 xFile = OpenFileDialog1.FileName
-                ' The old row for this ID is deleted first so that the insert below leaves one
-                ' stored file per ID.
-                EseguiSql("DELETE FROM FILESTORAGE WHERE ID=N'" & txtID.Text.Replace("'", "''") & "'")
+                ' The old row for this ID is replaced in the same transaction as the insert, so
+                ' one stored file is left per ID.
                 ' This call reports its own database errors, so the version boxes below are filled
                 ' even when the save failed.
                 InserisciFile(xFile, "TALSATIX", txtID.Text, xTipo, xEstensione)
@@ -84,23 +83,31 @@ Public Class frmUpdater
         bArray = IO.File.ReadAllBytes(vFile)
 
         Dim cmd As New SqlClient.SqlCommand
+        Dim tr As SqlClient.SqlTransaction = Nothing
 
         cmd.Connection = Connection
 
         Try
             Connection.Open()
+            tr = Connection.BeginTransaction()
+            cmd.Transaction = tr
             cmd.CommandText =
-                "INSERT INTO FILESTORAGE(id, nome_file, contenuto, tipo, estensione)VALUES(@id, @filename, @content, @tipo, @estensione)"
+                "DELETE FROM FILESTORAGE WHERE id=@id; INSERT INTO FILESTORAGE(id, nome_file, contenuto, tipo, estensione)VALUES(@id, @filename, @content, @tipo, @estensione)"
             cmd.Parameters.Add(New SqlClient.SqlParameter("@id", vId))
             cmd.Parameters.Add(New SqlClient.SqlParameter("@filename", vNomeModello))
             cmd.Parameters.Add(New SqlClient.SqlParameter("@content", bArray))
             cmd.Parameters.Add(New SqlClient.SqlParameter("@tipo", vTipo))
             cmd.Parameters.Add(New SqlClient.SqlParameter("@estensione", vEstensione))
             cmd.ExecuteNonQuery()
+            tr.Commit()
             Connection.Close()
             MsgBox("Saved")
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If tr IsNot Nothing Then tr.Dispose()
+            Connection.Close()
+            cmd.Dispose()
         End Try
 
     End Sub

@@ -19,6 +19,7 @@ Namespace Global.System.Data.SqlClient
         Public Property CommandText As String = ""
         Public Property CommandType As CommandType = Global.System.Data.CommandType.Text
         Public ReadOnly Property Parameters As New SqlParameterCollection
+        Public Property Transaction As SqlTransaction
 
         Public Function ExecuteNonQuery() As Integer
             Using c = Prepara("ExecuteNonQuery")
@@ -69,7 +70,7 @@ Namespace Global.System.Data.SqlClient
             Else
                 testo = TSql.Traduci(CommandText)
             End If
-            Dim c As New SqliteCommand(testo, Connection.Interna)
+            Dim c As New SqliteCommand(testo, Connection.Interna) With {.Transaction = Transaction?.Interna}
             For Each p In Parameters.Elenco
                 c.Parameters.Add(New SqliteParameter(p.ParameterName, p.ValoreDaInviare()))
             Next

@@ -36,6 +36,10 @@ Namespace Global.System.Data.SqlClient
             Interna = c
         End Sub
 
+        Public Function BeginTransaction() As SqlTransaction
+            Return New SqlTransaction(Interna.BeginTransaction())
+        End Function
+
         Public Sub Close()
             If Interna Is Nothing Then Return
             For Each r In Lettori.ToArray()
