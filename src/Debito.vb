@@ -73,7 +73,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
         cm = CType(BindingContext(GridFascicoli.DataSource, GridFascicoli.DataMember), CurrencyManager)
         Dim pd As PropertyDescriptor = cm.GetItemProperties()("ID")
         Dim RowIndex As Integer = CType(cm.List, IBindingList).Find(pd, vid)
-        GridViewFascicoli.FocusedRowHandle = RowIndex
+        GridViewFascicoli.FocusedRowHandle = GridViewFascicoli.GetRowHandle(RowIndex)
     End Sub
     Private Sub cmdAggiungi_Click(sender As Object, e As EventArgs) Handles cmdAggiungi.Click
         Dim vfrmNuovoAllegato As frmNuovoAllegato

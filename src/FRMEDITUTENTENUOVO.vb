@@ -109,7 +109,7 @@ Public Class frmEditUtenteNuovo
         Dim itemIndex As Integer = CType(cm.List, System.ComponentModel.IBindingList).Find(_IDPropertyDescriptor, vid)
 
         ' Select the found row
-        Me.GridViewCategorie.FocusedRowHandle = itemIndex
+        Me.GridViewCategorie.FocusedRowHandle = Me.GridViewCategorie.GetRowHandle(itemIndex)
 
     End Sub
 

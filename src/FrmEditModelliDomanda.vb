@@ -104,7 +104,7 @@ ORDER BY dbo.T_SEZIONI.ORDINE, dbo.T_SEZIONI.ID"
         currencyPos = cm.GetItemProperties.Item("ID")
         Dim rowIndex As Integer
         rowIndex = CType(cm.List, IBindingList).Find(currencyPos, vid)
-        Me.GridViewSezioni.FocusedRowHandle = rowIndex
+        Me.GridViewSezioni.FocusedRowHandle = Me.GridViewSezioni.GetRowHandle(rowIndex)
     End Sub
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click

@@ -95,7 +95,7 @@ WHERE        (dbo.D_DOMANDE.A_INTERVENTO = 1) AND (dbo.D_VERSIONI.BLOCCATO = 0) 
         Dim vWK_CurrencyManager As CurrencyManager = CType(BindingContext.Item(GridSezioni.DataSource, GridSezioni.DataMember), CurrencyManager)
         Dim vWK_Properties As PropertyDescriptorCollection = vWK_CurrencyManager.GetItemProperties
         Dim vWK_Indice As Integer = CType(vWK_CurrencyManager.List, IBindingList).Find(vWK_Properties("ID"), vid)
-        GridViewSezioni.FocusedRowHandle = vWK_Indice
+        GridViewSezioni.FocusedRowHandle = GridViewSezioni.GetRowHandle(vWK_Indice)
 
     End Sub
 

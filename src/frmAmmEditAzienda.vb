@@ -269,7 +269,7 @@ ORDER BY dbo.CRM_DIARIO.ID, dbo.CRM_DIARIO.DATA"
         cm = CType(BindingContext(GridDiario.DataSource, GridDiario.DataMember), CurrencyManager)
         pd = cm.GetItemProperties().Item("ID")
         position = CType(cm.List, IBindingList).Find(pd, CObj(vid))
-        GridViewDiario.FocusedRowHandle = position
+        GridViewDiario.FocusedRowHandle = GridViewDiario.GetRowHandle(position)
 
     End Sub
 
@@ -465,7 +465,7 @@ ORDER BY DATA, ID"
         cm = CType(BindingContext(GridControlLicenze.DataSource, GridControlLicenze.DataMember), CurrencyManager)
         pd = cm.GetItemProperties().Item("ID")
         position = CType(cm.List, IBindingList).Find(pd, CObj(vid))
-        GridViewLicenze.FocusedRowHandle = position
+        GridViewLicenze.FocusedRowHandle = GridViewLicenze.GetRowHandle(position)
 
     End Sub
 

@@ -61,7 +61,7 @@ WHERE        (ID_STUDIO = " & licIdStudio.ToString & ")"
         Dim cm As CurrencyManager = DirectCast(BindingContext(GridSezioni.DataSource, GridSezioni.DataMember), CurrencyManager)
         Dim pd As System.ComponentModel.PropertyDescriptor = cm.GetItemProperties()("ID")
         Dim pos As Integer = CType(cm.List, System.ComponentModel.IBindingList).Find(pd, vid)
-        GridViewSezioni.FocusedRowHandle = pos
+        GridViewSezioni.FocusedRowHandle = GridViewSezioni.GetRowHandle(pos)
     End Sub
 
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click

@@ -57,7 +57,7 @@ Public Class frmAmmElencoProfessionisti
         Dim currencyManager1 As CurrencyManager = CType(BindingContext(GridSezioni.DataSource, GridSezioni.DataMember), CurrencyManager)
         Dim pdc As PropertyDescriptor = currencyManager1.GetItemProperties()("ID")
         Dim rowIndex As Integer = CType(currencyManager1.List, IBindingList).Find(pdc, vid)
-        GridViewSezioni.FocusedRowHandle = rowIndex
+        GridViewSezioni.FocusedRowHandle = GridViewSezioni.GetRowHandle(rowIndex)
     End Sub
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click
         Me.Close()

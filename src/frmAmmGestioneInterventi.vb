@@ -113,7 +113,7 @@ WHERE        (dbo.D_DOMANDE.A_INTERVENTO = 1) AND (dbo.D_VERSIONI.BLOCCATO = 0) 
         pd = pdc("ID_DOMANDA")
         Dim irow As Integer
         irow = CType(MyCm.List, IBindingList).Find(pd, vid)
-        GridViewSezioni.FocusedRowHandle = irow
+        GridViewSezioni.FocusedRowHandle = GridViewSezioni.GetRowHandle(irow)
     End Sub
 
     Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click

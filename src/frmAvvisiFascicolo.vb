@@ -85,7 +85,7 @@ ORDER BY dbo.T_SEZIONI.ORDINE, dbo.T_GRUPPI.ORDINE"
         prop = cm.GetItemProperties()("ID")
         ' Find gives -1 when the id is missing.
         rowcount = CType(cm.List, System.ComponentModel.IBindingList).Find(prop, vid)
-        GridViewFascicoli.FocusedRowHandle = rowcount
+        GridViewFascicoli.FocusedRowHandle = GridViewFascicoli.GetRowHandle(rowcount)
 
     End Sub
 

@@ -108,10 +108,10 @@ Public Class frmAziSelezionaFascicolo
     Private Sub PuntaRecord(ByVal vid As Long)
         Dim cm As CurrencyManager = CType(Me.BindingContext(GridFascicoli.DataSource, GridFascicoli.DataMember), CurrencyManager)
         Dim pp As System.ComponentModel.PropertyDescriptor = cm.GetItemProperties.Item("ID")
-        ' Find gives the list index of the row with this ID, and that index is used directly as
-        ' the grid row handle.
+        ' Find gives the list index of the row with this ID, and the grid turns that index into
+        ' its row handle.
         Dim indice As Integer = CType(cm.List, System.ComponentModel.IBindingList).Find(pp, vid)
-        Me.GridViewFascicoli.FocusedRowHandle = indice
+        Me.GridViewFascicoli.FocusedRowHandle = Me.GridViewFascicoli.GetRowHandle(indice)
     End Sub
     Public Sub Conferma()
 

@@ -131,7 +131,7 @@ Public Class frmCliDomande
         prop1 = vcm.GetItemProperties()("ID")
 
         lRow = CType(vcm.List, System.ComponentModel.IBindingList).Find(prop1, vid)
-        GridViewDomande.FocusedRowHandle = lRow
+        GridViewDomande.FocusedRowHandle = GridViewDomande.GetRowHandle(lRow)
 
     End Sub
     Public Sub AggiornaDatiAllegati()
@@ -201,7 +201,7 @@ Public Class frmCliDomande
         prop1 = vcm.GetItemProperties()("ID")
 
         lRow = CType(vcm.List, System.ComponentModel.IBindingList).Find(prop1, vid)
-        GridViewAllegati.FocusedRowHandle = lRow
+        GridViewAllegati.FocusedRowHandle = GridViewAllegati.GetRowHandle(lRow)
 
     End Sub
     Private Sub SimpleButton6_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton6.Click

@@ -75,7 +75,7 @@ Public Class frmCliGruppi
         Dim currencyManager1 As CurrencyManager = CType(Me.BindingContext(GridDomande.DataSource, GridDomande.DataMember), CurrencyManager)
         Dim pd As PropertyDescriptor = currencyManager1.GetItemProperties()("ID")
         Dim index As Integer = CType(currencyManager1.List, IBindingList).Find(pd, vid)
-        GridViewDomande.FocusedRowHandle = index
+        GridViewDomande.FocusedRowHandle = GridViewDomande.GetRowHandle(index)
     End Sub
 
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click

@@ -51,7 +51,7 @@ Public Class frmCliSelezionaFascicolo
     Private Sub PuntaRecord(ByVal vid As Long)
         Dim cm As CurrencyManager = CType(BindingContext(GridFascicoli.DataSource, GridFascicoli.DataMember), CurrencyManager)
         Dim pd As PropertyDescriptor = cm.GetItemProperties()("ID")
-        GridViewFascicoli.FocusedRowHandle = CType(cm.List, IBindingList).Find(pd, vid)
+        GridViewFascicoli.FocusedRowHandle = GridViewFascicoli.GetRowHandle(CType(cm.List, IBindingList).Find(pd, vid))
     End Sub
 
     ''' <summary>

@@ -73,7 +73,7 @@ ORDER BY dbo.T_SEZIONI.ORDINE"
         Dim position As Integer
         ' Find returns the list index, or -1 if the id is absent.
         position = CType(myCM.List, IBindingList).Find(pr, vid)
-        GridViewSezioni.FocusedRowHandle = position
+        GridViewSezioni.FocusedRowHandle = GridViewSezioni.GetRowHandle(position)
     End Sub
 
     Private Sub SimpleButton6_Click(sender As Object, e As EventArgs) Handles SimpleButton6.Click

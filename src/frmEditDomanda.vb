@@ -184,10 +184,10 @@ Public Class frmEditDomanda
         currencyManager1 = CType(BindingContext(GridModelli.DataSource, GridModelli.DataMember), CurrencyManager)
         itemProperties = currencyManager1.GetItemProperties
         propertyDescriptor = itemProperties("ID")
-        ' The list position is used as the row handle. That only matches the grid row while no
-        ' sort or filter is applied.
+        ' The list position is turned into the grid's row handle, which differs once the grid is
+        ' sorted or filtered.
         Position = CType(currencyManager1.List, IBindingList).Find(propertyDescriptor, vid)
-        Me.GridViewModelli.FocusedRowHandle = Position
+        Me.GridViewModelli.FocusedRowHandle = Me.GridViewModelli.GetRowHandle(Position)
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click

@@ -98,7 +98,7 @@ ORDER BY ORDINE, ID"
         Dim bm As CurrencyManager = Me.BindingContext(GridFascicoli.DataSource, GridFascicoli.DataMember)
         Dim pro As PropertyDescriptor = bm.GetItemProperties().Item("ID")
         Dim rowCorr As Integer = CType(bm.List, IBindingList).Find(pro, vid)
-        GridViewFascicoli.FocusedRowHandle = rowCorr
+        GridViewFascicoli.FocusedRowHandle = GridViewFascicoli.GetRowHandle(rowCorr)
 
     End Sub
     Private Sub frmEditGruppo_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -83,10 +83,10 @@ ORDER BY ORDINE, ID"
         Dim Prop As System.ComponentModel.PropertyDescriptor
         Prop = vDT.GetItemProperties().Item("ID")
         Dim nRow As Integer
-        ' The list position is used as the grid row handle. The two match only while the view
-        ' shows rows in data-source order.
+        ' The list position is turned into the grid row handle, as the two differ once the view
+        ' no longer shows rows in data-source order.
         nRow = CType(vDT.List, System.ComponentModel.IBindingList).Find(Prop, vId)
-        GridViewDomande.FocusedRowHandle = nRow
+        GridViewDomande.FocusedRowHandle = GridViewDomande.GetRowHandle(nRow)
     End Sub
 
     Private cNumeroRighe As Short = 0

@@ -88,7 +88,7 @@ ORDER BY dbo.T_SEZIONI.ORDINE, dbo.T_SEZIONI.ID"
         Dim cm As CurrencyManager = BindingContext(GridSezioni.DataSource, GridSezioni.DataMember)
         Dim pd As PropertyDescriptor = cm.GetItemProperties()("ID")
         Dim foundRowIndex As Integer = CType(cm.List, IBindingList).Find(pd, vid)
-        GridViewSezioni.FocusedRowHandle = foundRowIndex
+        GridViewSezioni.FocusedRowHandle = GridViewSezioni.GetRowHandle(foundRowIndex)
 
     End Sub
 

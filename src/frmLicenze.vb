@@ -80,7 +80,7 @@ ORDER BY dbo.LICENZE.UTENZA"
         Dim prop As System.ComponentModel.PropertyDescriptor = cm.GetItemProperties()("ID")
         ' Find returns -1 when the ID is not in the list.
         Dim vRiga As Integer = DirectCast(cm.List, System.ComponentModel.IBindingList).Find(prop, vid)
-        GridViewLicenze.FocusedRowHandle = vRiga
+        GridViewLicenze.FocusedRowHandle = GridViewLicenze.GetRowHandle(vRiga)
     End Sub
     Private Sub SimpleButton6_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton6.Click
         Dim vId As Long = Id()

@@ -68,7 +68,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
         Dim xPosizione As Integer
         ' Find returns -1 when no row has that ID.
         xPosizione = CType(xCM.List, IBindingList).Find(xProdutto, vid)
-        Me.GridViewFascicoli.FocusedRowHandle = xPosizione
+        Me.GridViewFascicoli.FocusedRowHandle = Me.GridViewFascicoli.GetRowHandle(xPosizione)
 
     End Sub
     Private Sub cmdAggiungi_Click(sender As Object, e As EventArgs) Handles cmdAggiungi.Click

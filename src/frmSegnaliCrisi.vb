@@ -88,7 +88,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
 
     ''' <summary>
     ''' Focuses the grid row whose ID column equals vid. Find returns a position in the bound list,
-    ''' used directly as the row handle.
+    ''' which the grid turns into its row handle.
     ''' </summary>
     Private Sub PuntaRecord(vid As Long)
         Dim myCurrencyManager As CurrencyManager
@@ -106,7 +106,7 @@ ORDER BY dbo.D_ALLEGATI.ID"
 
         myRow = (DirectCast(myCurrencyManager.List, IBindingList)).Find(myProp, searchValue)
 
-        GridViewFascicoli.FocusedRowHandle = myRow
+        GridViewFascicoli.FocusedRowHandle = GridViewFascicoli.GetRowHandle(myRow)
     End Sub
 
     ''' <summary>

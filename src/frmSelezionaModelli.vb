@@ -50,7 +50,7 @@ Public Class frmSelezionaModelli
     Private Sub PuntaRecord(ByVal vid As String)
         Dim cm As CurrencyManager = CType(BindingContext(GridModelli.DataSource, GridModelli.DataMember), CurrencyManager)
         Dim pd As PropertyDescriptor = cm.GetItemProperties()("ID")
-        GridViewModelli.FocusedRowHandle = CType(cm.List, IBindingList).Find(pd, vid)
+        GridViewModelli.FocusedRowHandle = GridViewModelli.GetRowHandle(CType(cm.List, IBindingList).Find(pd, vid))
     End Sub
 
     Public Sub Conferma()

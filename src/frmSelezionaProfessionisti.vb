@@ -43,7 +43,7 @@ Public Class frmSelezionaProfessionisti
     Private Sub PuntaRecord(ByVal vid As Long)
         Dim cm As CurrencyManager = CType(BindingContext(GridProfessionisti.DataSource, GridProfessionisti.DataMember), CurrencyManager)
         Dim pd As PropertyDescriptor = cm.GetItemProperties()("ID")
-        GridViewProfessionisti.FocusedRowHandle = CType(cm.List, IBindingList).Find(pd, vid)
+        GridViewProfessionisti.FocusedRowHandle = GridViewProfessionisti.GetRowHandle(CType(cm.List, IBindingList).Find(pd, vid))
     End Sub
 
     Public Sub Conferma()

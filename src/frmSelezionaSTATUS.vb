@@ -36,7 +36,7 @@ Public Class frmSelezionaSTATUS
         Dim pd As PropertyDescriptor
         pd = pdc.Item("ID")
         Dim IndexToSelect As Integer = CType(vcm.List, IBindingList).Find(pd, vid)
-        GridView1.FocusedRowHandle = IndexToSelect
+        GridView1.FocusedRowHandle = GridView1.GetRowHandle(IndexToSelect)
     End Sub
 
     Private Sub BindData(Optional ByVal vTesto As String = "")

@@ -29,7 +29,7 @@ Public Class frmSelezionaTIPOLOGIA_DIARIO
         Dim pdc As ComponentModel.PropertyDescriptorCollection = cm.GetItemProperties
         Dim pdcID As ComponentModel.PropertyDescriptor = pdc("ID")
         Dim Riga As Integer = DirectCast(cm.List, ComponentModel.IBindingList).Find(pdcID, vid)
-        GridView1.FocusedRowHandle = Riga
+        GridView1.FocusedRowHandle = GridView1.GetRowHandle(Riga)
     End Sub
     Private Sub BindData(Optional vTesto As String = "")
 

@@ -53,7 +53,7 @@ Public Class frmSelezionaUtenti
     Private Sub PuntaRecord(ByVal vid As Long)
         Dim cm As CurrencyManager = CType(BindingContext(GridUtenti.DataSource, GridUtenti.DataMember), CurrencyManager)
         Dim pd As PropertyDescriptor = cm.GetItemProperties()("ID")
-        GridViewUtenti.FocusedRowHandle = CType(cm.List, IBindingList).Find(pd, vid)
+        GridViewUtenti.FocusedRowHandle = GridViewUtenti.GetRowHandle(CType(cm.List, IBindingList).Find(pd, vid))
     End Sub
 
     Public Sub Conferma()
