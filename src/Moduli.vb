@@ -44,7 +44,6 @@ Module Moduli
                 vAdapter.SelectCommand = vCmd
                 vAdapter.Fill(vTabella)
             End Using
-        Catch ex As Exception
         Finally
             Connection.Close()
         End Try

@@ -86,8 +86,11 @@ Public Class clsSYS_PACKAGES
 
     Private Sub Esegui(ByVal cmd As SqlCommand)
         Connection.Open()
-        cmd.ExecuteNonQuery()
-        Connection.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            Connection.Close()
+        End Try
     End Sub
 
 End Class
