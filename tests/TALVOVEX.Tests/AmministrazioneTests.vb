@@ -151,7 +151,7 @@ Public Class AmministrazioneTests
         Assert.Equal(1L, Conta("SELECT ID FROM CRM_DASHBOARD WHERE ID=" & nuovo))
     End Sub
 
-    ' A2 (issue 12): cancelling a new client removes the company and its dashboard row.
+    ' A2: cancelling a new client removes the company and its dashboard row.
     <Fact>
     Public Sub A2_AnnullaNuovoClienteEliminaLaDashboard()
         Dim nuovo As Long
@@ -354,7 +354,7 @@ Public Class AmministrazioneTests
         Assert.Equal(Now.Date, CDate(nota(0)("DATA")))
     End Sub
 
-    ' A8 (issue 11): a licence request (after a 31-character HWID is refused) opens the message form,
+    ' A8: a licence request (after a 31-character HWID is refused) opens the message form,
     ' and "Invia" delivers the notice to the SMTP server of the settings.
     <Fact>
     Public Sub A8_RichiestaLicenzaInviaEmail()

@@ -30,7 +30,7 @@ Public Class FascicoloDebitoTests
         Db.Dispose()
     End Sub
 
-    ' C8 in "Gestione del Debito" (issue 9): add two attachments, replace one, view one, delete one; Annulla closes.
+    ' C8 in "Gestione del Debito": add two attachments, replace one, view one, delete one; Annulla closes.
     <Fact>
     Public Sub GestioneDebito_AllegatiAggiungiAggiornaVisualizzaElimina()
         Dim bilancio = File("bilancio.pdf", "Bilancio 2024")

@@ -237,7 +237,7 @@ Public Class ModelliSviluppatoreTests
         Assert.True(sezione.LIC_B)
     End Sub
 
-    ' Issue 12: a template group that a client dossier uses is not deleted, though it has no questions.
+    ' A template group that a client dossier uses is not deleted, though it has no questions.
     <Fact>
     Public Sub Gruppi_UsatoDaUnFascicoloNonSiCancella()
         CreaModello()
@@ -310,7 +310,7 @@ Public Class ModelliSviluppatoreTests
         Assert.Equal("Organigramma firmato", gruppo.DESCRIZIONE_ALLEGATO)
     End Sub
 
-    ' Issue 12 (A20): a model is linked to a question once; choosing it again for the same question is refused.
+    ' A20: a model is linked to a question once; choosing it again for the same question is refused.
     <Fact>
     Public Sub ModelloDomanda_CollegatoUnaVolta()
         CreaModello()

@@ -44,7 +44,7 @@ Public Class QuestionarioTests
     End Sub
 
     ' C11: two questions answered from "Questionari"; closing the group, then the section, revalidates them.
-    ' The groups grid shows the group's compiled flag in column C (issue 12).
+    ' The groups grid shows the group's compiled flag in column C.
     <Fact>
     Public Sub Questionari_RisposteEValidazione()
         Db.Esegui("UPDATE D_GRUPPI SET COMPILATO=1 WHERE ID_T_GRUPPO=15")
@@ -289,7 +289,7 @@ Public Class QuestionarioTests
         Assert.Equal(identificativo & ".pdf", Valore("SELECT D_ALLEGATI FROM D_GRUPPI WHERE ID=" & gruppo))
     End Sub
 
-    ' Issue 12: a document that a group of another dossier still uses keeps its file when deleted here;
+    ' A document that a group of another dossier still uses keeps its file when deleted here;
     ' deleting its last link removes the file.
     <Fact>
     Public Sub AllegatiGruppo_FileCondivisoResta()
