@@ -258,15 +258,15 @@ Public Class clsT_VERSIONI
         Dim dtGrp As New DataTable
         Dim dtDom As New DataTable
 
-        Dim aIdNuovePatent As Long
+        Dim aIdNuovaVersione As Long
         Dim aIdNuoveSezioni As Long
 
         mRec.Locate(vIdFascicolo)
 
         ' Inserisci stores the copy under a new ticket ID and points mRec.ID at it, so the next
         ' Registra writes to the copy rather than to the source row.
-        aIdNuovePatent = mRec.Inserisci
-        If aIdNuovePatent = 0 Then Return 0
+        aIdNuovaVersione = mRec.Inserisci
+        If aIdNuovaVersione = 0 Then Return 0
 
         '************************************************************************
 
@@ -279,7 +279,7 @@ Public Class clsT_VERSIONI
         For Each dRow In dtSez.Rows
 
             mSez.Locate(Convert.ToInt64(dRow.Item("ID")))
-            mSez.ID_T_VERSIONE = aIdNuovePatent
+            mSez.ID_T_VERSIONE = aIdNuovaVersione
             aIdNuoveSezioni = mSez.Inserisci
             ' Clear drops the previous section's groups so that only this section's rows are
             ' looped over. dtDom is cleared for the same reason.
@@ -306,7 +306,7 @@ Public Class clsT_VERSIONI
 
         Next
 
-        Return aIdNuovePatent
+        Return aIdNuovaVersione
 
     End Function
 

@@ -63,11 +63,11 @@ ORDER BY dbo.D_ALLEGATI.ID"
         xBindingContext = Me.BindingContext.Item(GridFascicoli.DataSource, GridFascicoli.DataMember)
         Dim xCM As CurrencyManager
         xCM = CType(xBindingContext, CurrencyManager)
-        Dim xProdutto As PropertyDescriptor
-        xProdutto = xCM.GetItemProperties.Item("ID")
+        Dim xProprietaId As PropertyDescriptor
+        xProprietaId = xCM.GetItemProperties.Item("ID")
         Dim xPosizione As Integer
         ' Find returns -1 when no row has that ID.
-        xPosizione = CType(xCM.List, IBindingList).Find(xProdutto, vid)
+        xPosizione = CType(xCM.List, IBindingList).Find(xProprietaId, vid)
         Me.GridViewFascicoli.FocusedRowHandle = Me.GridViewFascicoli.GetRowHandle(xPosizione)
 
     End Sub
