@@ -509,8 +509,9 @@ Public Class clsD_DOMANDE
 		' With ID 0 nothing is derived or written, so load or insert the row before calling this.
 		If mvarID <> 0 Then
 			' R_RISPOSTA is derived here and overwrites any text already held. It becomes "SI"
-			' when A_SI is True and "NO" in every other case.
-			If mvarA_SI = True Then
+			' when R_SI is True, or when A_SI is True with the intervention completed, and "NO" in
+			' every other case.
+			If mvarR_SI = True Then
 				mvarR_RISPOSTA = "SI"
 			Else
 				If mvarA_SI = True Then

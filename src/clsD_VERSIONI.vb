@@ -387,6 +387,7 @@ Public Class clsD_VERSIONI
             xD_Sezioni.ID_T_SEZIONE = xT_Sezioni.ID
             xD_Sezioni.ATTIVA = True
             aIdNewSezione = xD_Sezioni.Inserisci()
+            If aIdNewSezione = 0 Then Return False
 
             ' The same table is reused for every section, so it is emptied before each refill.
             aDtGruppi.Clear()
@@ -412,6 +413,7 @@ Public Class clsD_VERSIONI
                 xD_Gruppi.DATA_SCADENZA = Now.Date
 
                 aIdNewGruppo = xD_Gruppi.Inserisci()
+                If aIdNewGruppo = 0 Then Return False
 
                 aDtDomande.Clear()
                 Call RiempiDataTable(aDtDomande, "SELECT ID FROM T_DOMANDE WHERE ID_T_GRUPPO=" & xT_Gruppi.ID.ToString)
@@ -446,8 +448,8 @@ Public Class clsD_VERSIONI
                 Next aRowDomanda
             Next aRowGruppo
         Next aRowSez
-        ' Always returns True. Failures inside the inserts surface only through their own
-        ' handling.
+        ' A failed section or group insert returns False before any child is given parent id 0.
+        ' Other failures surface only through their own handling.
         Return True
     End Function
 
@@ -539,6 +541,7 @@ Public Class clsD_VERSIONI
         ' Inserisci sets mvarID to the new id, so the Registra below updates the copy, not the
         ' source dossier. The copy keeps the source's BLOCCATO, VALIDATO and notes as loaded.
         xIdNewFascicolo = xD_Versione.Inserisci()
+        If xIdNewFascicolo = 0 Then Return 0
         'PER FAR PARTIRE TT I PROGRESSIVI 
         xD_Versione.DATA = xSys.GetDataServer
         xD_Versione.DATA_AGGIORNAMENTO = xSys.GetDataServer
@@ -571,6 +574,7 @@ Public Class clsD_VERSIONI
             xD_Sezioni.Locate(Convert.ToInt64(aRowSez("ID")))
             xD_Sezioni.ID_FASCICOLO = xIdNewFascicolo
             xIdNewSezione = xD_Sezioni.Inserisci
+            If xIdNewSezione = 0 Then Return 0
 
             aDtSezioneGruppo.Clear()
             Call RiempiDataTable(aDtSezioneGruppo, "SELECT ID FROM D_GRUPPI WHERE ID_SEZIONE=" & Convert.ToInt64(aRowSez("ID")))
@@ -579,6 +583,7 @@ Public Class clsD_VERSIONI
                 xD_Gruppi.Locate(Convert.ToInt64(aRowGruppo("ID")))
                 xD_Gruppi.ID_SEZIONE = xIdNewSezione
                 xIdNewGruppo = xD_Gruppi.Inserisci()
+                If xIdNewGruppo = 0 Then Return 0
 
                 'DUPLICO LE DOMANDE
                 aDtGruppoDomande.Clear()

@@ -305,7 +305,7 @@ Public Class clsTD_PROFESSIONISTI
             Dim rsLoad As New DataTable
             ' Apostrophes are doubled to stay inside the SQL string literal, for example O'Neil
             ' becomes 'O''Neil'.
-            RiempiDataTable(rsLoad, "SELECT ID FROM dbp.TD_PROFESSIONISTI WHERE IDCODE='" & Replace(vIdCode, "'", "''") & "'")
+            RiempiDataTable(rsLoad, "SELECT ID FROM dbo.TD_PROFESSIONISTI WHERE IDCODE='" & Replace(vIdCode, "'", "''") & "'")
             Dim row As DataRow = rsLoad.Rows(0)
             ' The ID value comes back as Object and is converted to Long for Locate.
             If Locate(row("ID")) = True Then

@@ -435,6 +435,7 @@ Public Class clsTD_UTENTI
 
         Using F = New frmCambiaPassword
             F.ShowDialog()
+            If F.Tag <> "C" Then Return False
             ' The user is reloaded after the dialog, so the save writes the other columns as
             ' currently stored.
             Locate(cid)

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The new password, typed twice. clsTD_UTENTI.CambiaPassword saves Password whatever the dialog
-''' returns, so the dialog closes only through Conferma.
+''' The new password, typed twice. clsTD_UTENTI.CambiaPassword saves Password only when Conferma
+''' has set Tag to "C".
 ''' </summary>
 Public Class frmCambiaPassword
 

@@ -107,7 +107,7 @@ Public Class frmCliSelezionaFascicolo
         Dim vBlocca As Boolean = (MsgBox("Bloccare il fascicolo di origine?", vbYesNo, cApplicationName) = vbYes)
         Dim cD As New clsD_VERSIONI
         Dim nId As Long = cD.DuplicaFascicolo(lId, vBlocca)
-        If vBlocca And lId = xAziIdFascicolo Then xAziFascicoloBloccato = True
+        If vBlocca And nId > 0 And lId = xAziIdFascicolo Then xAziFascicoloBloccato = True
         AggiornaDati()
         PuntaRecord(nId)
     End Sub

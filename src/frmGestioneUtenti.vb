@@ -6,6 +6,7 @@ Public Class frmGestioneUtenti
     Public WriteOnly Property ID_AZIENDA() As Long
         Set(ByVal value As Long)
             cIdAzienda = value
+            cAziende.Locate(value)
             ButtonAzienda.Text = cAziende.DENOMINAZIONE
         End Set
     End Property

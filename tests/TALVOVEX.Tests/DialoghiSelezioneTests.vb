@@ -135,7 +135,7 @@ Public Class DialoghiSelezioneTests
         Assert.Equal(1L, Conta("SELECT ID FROM D_SEZIONI WHERE ID_FASCICOLO=20"))
     End Sub
 
-    ' C2: a new user, a password change (typed wrong once), then the choice.
+    ' C2: a new user, a password change (typed wrong once, then one left unconfirmed), then the choice.
     <Fact>
     Public Sub Utenti_NuovoCambiaPasswordSeleziona()
         Dim anna As Long
@@ -144,6 +144,7 @@ Public Class DialoghiSelezioneTests
                              Dim sel = DirectCast(f, frmSelezionaUtenti)
                              sel.cmdNuovo.PerformClick()
                              anna = sel.Id()
+                             sel.cmdPassword.PerformClick()
                              sel.cmdPassword.PerformClick()
                              sel.cmdConferma.PerformClick()
                          End Sub)
@@ -163,6 +164,8 @@ Public Class DialoghiSelezioneTests
                              p.cmdConferma.PerformClick()
                          End Sub)
             risposte.Poi(Sub(f) RispostaDialoghi.Premi(f, "OK"))
+            ' The second change is closed (Alt+F4) without Conferma: the password stays.
+            risposte.Poi(Sub(f) DirectCast(f, frmCambiaPassword).Close())
             ' As frmAvvio's "Gestione Utenti" does.
             Dim utenti As New frmSelezionaUtenti
             utenti.ID_AZIENDA = xIdAzienda

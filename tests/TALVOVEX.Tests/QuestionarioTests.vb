@@ -110,6 +110,7 @@ Public Class QuestionarioTests
         Assert.Equal({"True", "False"}, sezioneV)
         Dim d16 = Tabella("SELECT * FROM D_DOMANDE WHERE ID_T_DOMANDE=16").Rows(0)
         Assert.True(CBool(d16("COMPILATO")))
+        Assert.Equal("SI", d16("R_RISPOSTA"))
         Assert.Equal("Organigramma del 2024", d16("NOTE"))
         Dim d17 = Tabella("SELECT * FROM D_DOMANDE WHERE ID_T_DOMANDE=17").Rows(0)
         Assert.True(CBool(d17("R_NO")))
